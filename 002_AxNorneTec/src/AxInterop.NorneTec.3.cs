@@ -471,6 +471,8 @@ namespace AxNorneTec
             set { base.Text = value; if( ocx != null ) { ocx.Text = value; } }
         }
 
+        private _DSpreadEvents_ScriptKeyUpEventHandler ScriptKeyUpEvent;
+        
         /// <summary>
         /// Occurs when a key is released.
         /// </summary>
@@ -479,12 +481,14 @@ namespace AxNorneTec
             // Synchronized locks on this instance, so concurrent add and remove calls cannot lose
             // a delegate through the read-modify-write of the field.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { a += value; }
+            add { ScriptKeyUpEvent += value; }
             // This takes the same lock as add, so subscribe and unsubscribe are serialized.
             // Removing a handler that was never added is a no-op for delegates.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { a -= value; }
+            remove { ScriptKeyUpEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptKeyPressEventHandler ScriptKeyPressEvent;
         
         /// <summary>
         /// Occurs when a key is pressed.
@@ -493,11 +497,13 @@ namespace AxNorneTec
         {
             // This takes the same instance lock as the other event accessors.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { b += value; }
+            add { ScriptKeyPressEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { b -= value; }
+            remove { ScriptKeyPressEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptKeyDownEventHandler ScriptKeyDownEvent;
         
         /// <summary>
         /// Occurs when a key is pressed.
@@ -507,11 +513,13 @@ namespace AxNorneTec
             // This takes the same instance lock. It is a separate field from ScriptKeyPress, so
             // each keeps its own handler list.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { c += value; }
+            add { ScriptKeyDownEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { c -= value; }
+            remove { ScriptKeyDownEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptBeforeUserSortEventHandler ScriptBeforeUserSortEvent;
         
         /// <summary>
         /// Occurs before the specified column is sorted.
@@ -520,11 +528,13 @@ namespace AxNorneTec
         {
             // This takes the same instance lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { d += value; }
+            add { ScriptBeforeUserSortEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { d -= value; }
+            remove { ScriptBeforeUserSortEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptOLEStartDragEventHandler ScriptOLEStartDragEvent;
         
         /// <summary>
         /// Occurs when the OLE drag operation has started.
@@ -533,11 +543,13 @@ namespace AxNorneTec
         {
             // This takes the same instance lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { f += value; }
+            add { ScriptOLEStartDragEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { f -= value; }
+            remove { ScriptOLEStartDragEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptOLEGiveFeedbackEventHandler ScriptOLEGiveFeedbackEvent;
         
         /// <summary>
         /// Occurs when the OLE DoDragDrop call is returning.
@@ -546,11 +558,13 @@ namespace AxNorneTec
         {
             // This takes the same instance lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { g += value; }
+            add { ScriptOLEGiveFeedbackEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { g -= value; }
+            remove { ScriptOLEGiveFeedbackEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptOLEDragOverEventHandler ScriptOLEDragOverEvent;
         
         /// <summary>
         /// Occurs when the drag cursor moves over the control.
@@ -559,11 +573,13 @@ namespace AxNorneTec
         {
             // This takes the same instance lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { h += value; }
+            add { ScriptOLEDragOverEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { h -= value; }
+            remove { ScriptOLEDragOverEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptOLEDragDropEventHandler ScriptOLEDragDropEvent;
         
         /// <summary>
         /// Occurs when the drop is invoked.
@@ -572,11 +588,13 @@ namespace AxNorneTec
         {
             // This takes the same instance lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { i += value; }
+            add { ScriptOLEDragDropEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { i -= value; }
+            remove { ScriptOLEDragDropEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptOLECompleteDragEventHandler ScriptOLECompleteDragEvent;
         
         /// <summary>
         /// Occurs when the OLE drag operation is complete.
@@ -585,11 +603,13 @@ namespace AxNorneTec
         {
             // This takes the same instance lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { j += value; }
+            add { ScriptOLECompleteDragEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { j -= value; }
+            remove { ScriptOLECompleteDragEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptTextTipFetchEventHandler ScriptTextTipFetchEvent;
         
         /// <summary>
         /// Fetch the text to show in the textip windows.
@@ -598,11 +618,13 @@ namespace AxNorneTec
         {
             // This takes the same instance lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { k += value; }
+            add { ScriptTextTipFetchEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { k -= value; }
+            remove { ScriptTextTipFetchEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptPrintMsgBoxEventHandler ScriptPrintMsgBoxEvent;
         
         /// <summary>
         /// Occurs before the control puts up its error message box.
@@ -611,11 +633,13 @@ namespace AxNorneTec
         {
             // This takes the same instance lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { l += value; }
+            add { ScriptPrintMsgBoxEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { l -= value; }
+            remove { ScriptPrintMsgBoxEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptQueryDataEventHandler ScriptQueryDataEvent;
         
         /// <summary>
         /// Occurs when data is requested by FarPoint Spread.
@@ -624,11 +648,13 @@ namespace AxNorneTec
         {
             // This takes the same instance lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { m += value; }
+            add { ScriptQueryDataEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { m -= value; }
+            remove { ScriptQueryDataEvent -= value; }
         }
+        
+        private _DSpreadEvents_ScriptQueryAdvanceEventHandler ScriptQueryAdvanceEvent;
         
         /// <summary>
         /// Event ScriptQueryAdvance.
@@ -637,10 +663,10 @@ namespace AxNorneTec
         {
             // This takes the same instance lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            add { n += value; }
+            add { ScriptQueryAdvanceEvent += value; }
             // Removal uses the same lock.
             [ System.Runtime.CompilerServices.MethodImpl( System.Runtime.CompilerServices.MethodImplOptions.Synchronized ) ]
-            remove { n -= value; }
+            remove { ScriptQueryAdvanceEvent -= value; }
         }
     }
 }

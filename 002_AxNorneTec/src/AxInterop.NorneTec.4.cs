@@ -1,8 +1,5 @@
 namespace AxNorneTec
 {
-    [global::System.ComponentModel.DefaultEventAttribute("Advance")]
-    [System.Windows.Forms.AxHost.ClsidAttribute("{41f841c0-ae16-11d5-8817-0050da6ef5e5}")]
-    [global::System.ComponentModel.DesignTimeVisibleAttribute(true)]
     public partial class AxfpSpread : System.Windows.Forms.AxHost
     {
         /// <summary>

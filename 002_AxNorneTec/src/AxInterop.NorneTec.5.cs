@@ -649,6 +649,16 @@ namespace AxNorneTec {
             return this.ocx.get_ColWidth(lCol);
         }
         
+        private AxfpSpreadEventMulticaster eventMulticaster;
+        
+        private System.Windows.Forms.AxHost.ConnectionPointCookie cookie;
+        
+        private msdatasrc.DataSource axDataSource;
+        
+        public AxfpSpread() : 
+                base("41f841c0-ae16-11d5-8817-0050da6ef5e5") {
+        }
+        
         /// <summary>
         /// Connects the control's event source to the multicaster, which calls back into the
         /// RaiseOn methods below. It passes this.ocx, so it depends on AttachInterfaces having
@@ -782,32 +792,32 @@ namespace AxNorneTec {
         }
         
         internal void RaiseOnScriptPrintAbort(object sender, _DSpreadEvents_ScriptPrintAbortEvent e) {
-            if ((this.ScriptPrintAbortEvent != null)) {
-                this.ScriptPrintAbortEvent(sender, e);
+            if ((this.ScriptPrintAbort != null)) {
+                this.ScriptPrintAbort(sender, e);
             }
         }
         
         internal void RaiseOnScriptLeaveRow(object sender, _DSpreadEvents_ScriptLeaveRowEvent e) {
-            if ((this.ScriptLeaveRowEvent != null)) {
-                this.ScriptLeaveRowEvent(sender, e);
+            if ((this.ScriptLeaveRow != null)) {
+                this.ScriptLeaveRow(sender, e);
             }
         }
         
         internal void RaiseOnScriptLeaveCell(object sender, _DSpreadEvents_ScriptLeaveCellEvent e) {
-            if ((this.ScriptLeaveCellEvent != null)) {
-                this.ScriptLeaveCellEvent(sender, e);
+            if ((this.ScriptLeaveCell != null)) {
+                this.ScriptLeaveCell(sender, e);
             }
         }
         
         internal void RaiseOnScriptDragDropBlock(object sender, _DSpreadEvents_ScriptDragDropBlockEvent e) {
-            if ((this.ScriptDragDropBlockEvent != null)) {
-                this.ScriptDragDropBlockEvent(sender, e);
+            if ((this.ScriptDragDropBlock != null)) {
+                this.ScriptDragDropBlock(sender, e);
             }
         }
         
         internal void RaiseOnScriptDataFill(object sender, _DSpreadEvents_ScriptDataFillEvent e) {
-            if ((this.ScriptDataFillEvent != null)) {
-                this.ScriptDataFillEvent(sender, e);
+            if ((this.ScriptDataFill != null)) {
+                this.ScriptDataFill(sender, e);
             }
         }
         
@@ -817,8 +827,8 @@ namespace AxNorneTec {
         /// CFSetResult to return a value.
         /// </summary>
         internal void RaiseOnScriptCustomFunction(object sender, _DSpreadEvents_ScriptCustomFunctionEvent e) {
-            if ((this.ScriptCustomFunctionEvent != null)) {
-                this.ScriptCustomFunctionEvent(sender, e);
+            if ((this.ScriptCustomFunction != null)) {
+                this.ScriptCustomFunction(sender, e);
             }
         }
         
@@ -859,38 +869,242 @@ namespace AxNorneTec {
         }
         
         internal void RaiseOnAfterUserSort(object sender, _DSpreadEvents_AfterUserSortEvent e) {
-            if ((this.AfterUserSortEvent != null)) {
-                this.AfterUserSortEvent(sender, e);
+            if ((this.AfterUserSort != null)) {
+                this.AfterUserSort(sender, e);
             }
         }
         
         internal void RaiseOnBeforeUserSort(object sender, _DSpreadEvents_BeforeUserSortEvent e) {
-            if ((this.BeforeUserSortEvent != null)) {
-                this.BeforeUserSortEvent(sender, e);
+            if ((this.BeforeUserSort != null)) {
+                this.BeforeUserSort(sender, e);
             }
         }
         
         internal void RaiseOnOLEStartDrag(object sender, _DSpreadEvents_OLEStartDragEvent e) {
-            if ((this.OLEStartDragEvent != null)) {
-                this.OLEStartDragEvent(sender, e);
+            if ((this.OLEStartDrag != null)) {
+                this.OLEStartDrag(sender, e);
             }
         }
         
         internal void RaiseOnOLESetData(object sender, _DSpreadEvents_OLESetDataEvent e) {
-            if ((this.OLESetDataEvent != null)) {
-                this.OLESetDataEvent(sender, e);
+            if ((this.OLESetData != null)) {
+                this.OLESetData(sender, e);
             }
         }
         
         internal void RaiseOnOLEGiveFeedback(object sender, _DSpreadEvents_OLEGiveFeedbackEvent e) {
-            if ((this.OLEGiveFeedbackEvent != null)) {
-                this.OLEGiveFeedbackEvent(sender, e);
+            if ((this.OLEGiveFeedback != null)) {
+                this.OLEGiveFeedback(sender, e);
             }
         }
         
         internal void RaiseOnOLEDragOver(object sender, _DSpreadEvents_OLEDragOverEvent e) {
-            if ((this.OLEDragOverEvent != null)) {
-                this.OLEDragOverEvent(sender, e);
+            if ((this.OLEDragOver != null)) {
+                this.OLEDragOver(sender, e);
+            }
+        }
+        
+        internal void RaiseOnAdvance(object sender, _DSpreadEvents_AdvanceEvent e) {
+            if ((this.Advance != null)) {
+                this.Advance(sender, e);
+            }
+        }
+        
+        internal void RaiseOnBlockSelected(object sender, _DSpreadEvents_BlockSelectedEvent e) {
+            if ((this.BlockSelected != null)) {
+                this.BlockSelected(sender, e);
+            }
+        }
+        
+        internal void RaiseOnButtonClicked(object sender, _DSpreadEvents_ButtonClickedEvent e) {
+            if ((this.ButtonClicked != null)) {
+                this.ButtonClicked(sender, e);
+            }
+        }
+        
+        internal void RaiseOnChange(object sender, _DSpreadEvents_ChangeEvent e) {
+            if ((this.Change != null)) {
+                this.Change(sender, e);
+            }
+        }
+        
+        internal void RaiseOnClickEvent(object sender, _DSpreadEvents_ClickEvent e) {
+            if ((this.ClickEvent != null)) {
+                this.ClickEvent(sender, e);
+            }
+        }
+        
+        internal void RaiseOnColWidthChange(object sender, _DSpreadEvents_ColWidthChangeEvent e) {
+            if ((this.ColWidthChange != null)) {
+                this.ColWidthChange(sender, e);
+            }
+        }
+        
+        internal void RaiseOnCustomFunction(object sender, _DSpreadEvents_CustomFunctionEvent e) {
+            if ((this.CustomFunction != null)) {
+                this.CustomFunction(sender, e);
+            }
+        }
+        
+        internal void RaiseOnDataColConfig(object sender, _DSpreadEvents_DataColConfigEvent e) {
+            if ((this.DataColConfig != null)) {
+                this.DataColConfig(sender, e);
+            }
+        }
+        
+        internal void RaiseOnDataFill(object sender, _DSpreadEvents_DataFillEvent e) {
+            if ((this.DataFill != null)) {
+                this.DataFill(sender, e);
+            }
+        }
+        
+        internal void RaiseOnDblClick(object sender, _DSpreadEvents_DblClickEvent e) {
+            if ((this.DblClick != null)) {
+                this.DblClick(sender, e);
+            }
+        }
+        
+        internal void RaiseOnDragDropBlock(object sender, _DSpreadEvents_DragDropBlockEvent e) {
+            if ((this.DragDropBlock != null)) {
+                this.DragDropBlock(sender, e);
+            }
+        }
+        
+        internal void RaiseOnDrawItem(object sender, _DSpreadEvents_DrawItemEvent e) {
+            if ((this.DrawItem != null)) {
+                this.DrawItem(sender, e);
+            }
+        }
+        
+        internal void RaiseOnEditError(object sender, _DSpreadEvents_EditErrorEvent e) {
+            if ((this.EditError != null)) {
+                this.EditError(sender, e);
+            }
+        }
+        
+        internal void RaiseOnEditModeEvent(object sender, _DSpreadEvents_EditModeEvent e) {
+            if ((this.EditModeEvent != null)) {
+                this.EditModeEvent(sender, e);
+            }
+        }
+        
+        internal void RaiseOnEnterRow(object sender, _DSpreadEvents_EnterRowEvent e) {
+            if ((this.EnterRow != null)) {
+                this.EnterRow(sender, e);
+            }
+        }
+        
+        internal void RaiseOnLeaveCell(object sender, _DSpreadEvents_LeaveCellEvent e) {
+            if ((this.LeaveCell != null)) {
+                this.LeaveCell(sender, e);
+            }
+        }
+        
+        internal void RaiseOnLeaveRow(object sender, _DSpreadEvents_LeaveRowEvent e) {
+            if ((this.LeaveRow != null)) {
+                this.LeaveRow(sender, e);
+            }
+        }
+        
+        internal void RaiseOnPrintAbort(object sender, _DSpreadEvents_PrintAbortEvent e) {
+            if ((this.PrintAbort != null)) {
+                this.PrintAbort(sender, e);
+            }
+        }
+        
+        internal void RaiseOnQueryAdvance(object sender, _DSpreadEvents_QueryAdvanceEvent e) {
+            if ((this.QueryAdvance != null)) {
+                this.QueryAdvance(sender, e);
+            }
+        }
+        
+        internal void RaiseOnQueryData(object sender, _DSpreadEvents_QueryDataEvent e) {
+            if ((this.QueryData != null)) {
+                this.QueryData(sender, e);
+            }
+        }
+        
+        internal void RaiseOnRightClick(object sender, _DSpreadEvents_RightClickEvent e) {
+            if ((this.RightClick != null)) {
+                this.RightClick(sender, e);
+            }
+        }
+        
+        internal void RaiseOnRowHeightChange(object sender, _DSpreadEvents_RowHeightChangeEvent e) {
+            if ((this.RowHeightChange != null)) {
+                this.RowHeightChange(sender, e);
+            }
+        }
+        
+        internal void RaiseOnSelChange(object sender, _DSpreadEvents_SelChangeEvent e) {
+            if ((this.SelChange != null)) {
+                this.SelChange(sender, e);
+            }
+        }
+        
+        internal void RaiseOnTopLeftChange(object sender, _DSpreadEvents_TopLeftChangeEvent e) {
+            if ((this.TopLeftChange != null)) {
+                this.TopLeftChange(sender, e);
+            }
+        }
+        
+        internal void RaiseOnUserFormulaEntered(object sender, _DSpreadEvents_UserFormulaEnteredEvent e) {
+            if ((this.UserFormulaEntered != null)) {
+                this.UserFormulaEntered(sender, e);
+            }
+        }
+        
+        internal void RaiseOnVirtualClearData(object sender, _DSpreadEvents_VirtualClearDataEvent e) {
+            if ((this.VirtualClearData != null)) {
+                this.VirtualClearData(sender, e);
+            }
+        }
+        
+        internal void RaiseOnPrintMsgBox(object sender, _DSpreadEvents_PrintMsgBoxEvent e) {
+            if ((this.PrintMsgBox != null)) {
+                this.PrintMsgBox(sender, e);
+            }
+        }
+        
+        internal void RaiseOnComboCloseUp(object sender, _DSpreadEvents_ComboCloseUpEvent e) {
+            if ((this.ComboCloseUp != null)) {
+                this.ComboCloseUp(sender, e);
+            }
+        }
+        
+        internal void RaiseOnComboDropDown(object sender, _DSpreadEvents_ComboDropDownEvent e) {
+            if ((this.ComboDropDown != null)) {
+                this.ComboDropDown(sender, e);
+            }
+        }
+        
+        internal void RaiseOnComboSelChange(object sender, _DSpreadEvents_ComboSelChangeEvent e) {
+            if ((this.ComboSelChange != null)) {
+                this.ComboSelChange(sender, e);
+            }
+        }
+        
+        internal void RaiseOnTextTipFetch(object sender, _DSpreadEvents_TextTipFetchEvent e) {
+            if ((this.TextTipFetch != null)) {
+                this.TextTipFetch(sender, e);
+            }
+        }
+        
+        internal void RaiseOnEditChange(object sender, _DSpreadEvents_EditChangeEvent e) {
+            if ((this.EditChange != null)) {
+                this.EditChange(sender, e);
+            }
+        }
+        
+        internal void RaiseOnOLECompleteDrag(object sender, _DSpreadEvents_OLECompleteDragEvent e) {
+            if ((this.OLECompleteDrag != null)) {
+                this.OLECompleteDrag(sender, e);
+            }
+        }
+        
+        internal void RaiseOnOLEDragDrop(object sender, _DSpreadEvents_OLEDragDropEvent e) {
+            if ((this.OLEDragDrop != null)) {
+                this.OLEDragDrop(sender, e);
             }
         }
     }

@@ -5,7 +5,6 @@ namespace AxNorneTec
     using System.Runtime.InteropServices;
     using System.Windows.Forms;
 
-    [DefaultEvent("Advance"), DesignTimeVisible(true), ClsidAttribute("{41f841c0-ae16-11d5-8817-0050da6ef5e5}")]
     public partial class AxfpSpread : AxHost
     {
         /// <summary>

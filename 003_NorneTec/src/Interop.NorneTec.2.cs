@@ -939,5 +939,1151 @@ namespace NorneTec {
         [System.Runtime.InteropServices.DispIdAttribute(-552)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         void AboutBox();
+        
+        /// <summary>
+        /// The control's properties, each with the DispId that its wrapper in AxfpSpread carries.
+        /// DataSource is only ever set through this interface: the wrapper answers reads from its
+        /// own copy.
+        /// </summary>
+        [System.Runtime.InteropServices.DispIdAttribute(-517)]
+        string Text {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(-515)]
+        int hWnd {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(-514)]
+        bool Enabled {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(-513)]
+        uint ForeColor {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(-512)]
+        stdole.StdFont Font {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(-504)]
+        BorderStyleConstants BorderStyle {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(-501)]
+        uint BackColor {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(35)]
+        msdatasrc.DataSource DataSource {
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(36)]
+        bool DAutoCellTypes {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(37)]
+        bool DAutoFill {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(38)]
+        bool DAutoHeadings {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(39)]
+        bool DAutoSave {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(40)]
+        DAutoSizeColsConstants DAutoSizeCols {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(41)]
+        int DestCol {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(42)]
+        int DestRow {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(43)]
+        bool DInformActiveRowChange {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(44)]
+        bool DisplayColHeaders {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(45)]
+        bool DisplayRowHeaders {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(46)]
+        EditEnterActionConstants EditEnterAction {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(47)]
+        bool EditMode {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(48)]
+        bool EditModePermanent {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(49)]
+        bool EditModeReplace {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(50)]
+        short FileNum {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(51)]
+        short FloatDefCurrencyChar {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(52)]
+        short FloatDefDecimalChar {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(53)]
+        short FloatDefSepChar {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(54)]
+        string Formula {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(55)]
+        uint GrayAreaBackColor {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(56)]
+        uint GridColor {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(57)]
+        bool GridShowHoriz {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(58)]
+        bool GridShowVert {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(59)]
+        bool GridSolid {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(60)]
+        int hDCPrinter {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(61)]
+        short InterfaceDesigner {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(62)]
+        bool IsBlockSelected {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(63)]
+        int LeftCol {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(64)]
+        bool Lock {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(65)]
+        uint LockBackColor {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(66)]
+        uint LockForeColor {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(67)]
+        int MaxCols {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(68)]
+        int MaxRows {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(69)]
+        double MaxTextCellHeight {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(70)]
+        double MaxTextCellWidth {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(71)]
+        bool MoveActiveOnFocus {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(72)]
+        int MultiSelCount {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(73)]
+        int MultiSelIndex {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(74)]
+        bool NoBeep {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(75)]
+        bool NoBorder {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(76)]
+        OperationModeConstants OperationMode {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(77)]
+        PositionConstants Position {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(78)]
+        string PrintAbortMsg {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(79)]
+        bool PrintBorder {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(80)]
+        bool PrintColHeaders {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(81)]
+        bool PrintColor {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(82)]
+        string PrintFooter {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(83)]
+        bool PrintGrid {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(84)]
+        string PrintHeader {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(85)]
+        string PrintJobName {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(86)]
+        int PrintMarginBottom {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(87)]
+        int PrintMarginLeft {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(88)]
+        int PrintMarginRight {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(89)]
+        int PrintMarginTop {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(90)]
+        short PrintPageEnd {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(91)]
+        short PrintPageStart {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(92)]
+        bool PrintRowHeaders {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(93)]
+        bool PrintShadows {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(94)]
+        PrintTypeConstants PrintType {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(95)]
+        bool PrintUseDataMax {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(96)]
+        bool ProcessTab {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(97)]
+        bool Protect {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(98)]
+        bool ReDraw {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(99)]
+        bool RestrictCols {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(100)]
+        bool RestrictRows {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(101)]
+        bool RetainSelBlock {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(102)]
+        int Row {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(103)]
+        int Row2 {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(104)]
+        HeaderDisplayConstants RowHeaderDisplay {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(105)]
+        bool RowHidden {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(106)]
+        bool RowPageBreak {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(107)]
+        int RowsFrozen {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(108)]
+        bool ScrollBarExtMode {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(109)]
+        bool ScrollBarMaxAlign {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(110)]
+        ScrollBarsConstants ScrollBars {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(111)]
+        bool ScrollBarShowMax {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(112)]
+        int SelBlockCol {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(113)]
+        int SelBlockCol2 {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(188)]
+        string TypeTimeMin {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(189)]
+        bool TypeTimeSeconds {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(190)]
+        short TypeTimeSeparator {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(191)]
+        UnitTypeConstants UnitType {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(192)]
+        UserResizeConstants UserResize {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(193)]
+        UserResizeConstants2 UserResizeCol {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(194)]
+        UserResizeConstants2 UserResizeRow {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(195)]
+        string Value {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(196)]
+        int VirtualCurRowCount {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(197)]
+        int VirtualCurTop {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(198)]
+        int VirtualMaxRows {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(199)]
+        bool VirtualMode {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(200)]
+        int VirtualOverlap {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(201)]
+        int VirtualRows {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(202)]
+        bool VirtualScrollBuffer {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(203)]
+        int VisibleCols {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(204)]
+        int VisibleRows {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(205)]
+        bool VScrollSpecial {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(206)]
+        short VScrollSpecialType {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(207)]
+        bool FontBold {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(208)]
+        bool FontItalic {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(209)]
+        string FontName {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(210)]
+        float FontSize {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(211)]
+        bool FontStrikethru {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(212)]
+        bool FontUnderline {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(213)]
+        stdole.StdPicture CursorIcon {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(214)]
+        PrintOrientationConstants PrintOrientation {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(215)]
+        BackColorStyleConstants BackColorStyle {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(216)]
+        bool FormulaSync {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(272)]
+        TypeCheckTypeConstants TypeCheckType {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(273)]
+        AppearanceConstants Appearance {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(274)]
+        short TypeComboBoxMaxDrop {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(275)]
+        short TypeMaxEditLen {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(276)]
+        short TypeComboBoxWidth {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(277)]
+        TextTipConstants TextTip {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(278)]
+        int TextTipDelay {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(279)]
+        ScrollBarTrackConstants ScrollBarTrack {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(280)]
+        TypeVAlignConstants TypeVAlign {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(281)]
+        short ClipboardOptions {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(282)]
+        bool PrintSmartPrint {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(283)]
+        PrintPageOrderConstants PrintPageOrder {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(284)]
+        int PrintPageCount {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(285)]
+        int PrintFirstPageNumber {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(286)]
+        int PrintNextPageBreakCol {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(287)]
+        int PrintNextPageBreakRow {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(288)]
+        int TypeComboBoxhWnd {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(289)]
+        uint SelBackColor {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(290)]
+        uint SelForeColor {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(291)]
+        short TwoDigitYearMax {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(315)]
+        OLEDropModeConstants OLEDropMode {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(317)]
+        string DataMember {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(318)]
+        string CellNote {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(319)]
+        UserColActionConstants UserColAction {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(320)]
+        ShowScrollTipsConstants ShowScrollTips {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(321)]
+        CellNoteIndicatorConstants CellNoteIndicator {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(330)]
+        bool TypeEllipses {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(336)]
+        bool ScriptEnhanced {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(337)]
+        MergeConstants ColMerge {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(338)]
+        MergeConstants RowMerge {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(339)]
+        string ColID {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(340)]
+        int RowHeaderCols {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(341)]
+        int RowHeadersAutoTextIndex {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(342)]
+        int ColHeaderRows {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(343)]
+        int ColHeadersAutoTextIndex {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(344)]
+        int ColHeadersUserSortIndex {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(345)]
+        TypeComboAutoSearchConstants TypeComboBoxAutoSearch {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(346)]
+        double TypeSpinInc {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(347)]
+        bool TypeSpinWrap {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(348)]
+        bool TypeNegRed {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(349)]
+        double TypeCurrencyMin {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(350)]
+        double TypeCurrencyMax {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(351)]
+        string TypeCurrencyDecimal {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(352)]
+        string TypeCurrencySeparator {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(353)]
+        string TypeCurrencySymbol {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(354)]
+        TypeLeadingZeroConstants TypeCurrencyLeadingZero {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(355)]
+        short TypeCurrencyDecPlaces {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(356)]
+        TypeCurrencyNegStyleConstants TypeCurrencyNegStyle {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(357)]
+        TypeCurrencyPosStyleConstants TypeCurrencyPosStyle {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(358)]
+        bool TypeCurrencyShowSep {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(359)]
+        bool TypeCurrencyShowSymbol {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(360)]
+        double TypeNumberMin {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(361)]
+        double TypeNumberMax {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(362)]
+        string TypeNumberDecimal {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(363)]
+        string TypeNumberSeparator {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(364)]
+        TypeLeadingZeroConstants TypeNumberLeadingZero {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(365)]
+        short TypeNumberDecPlaces {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(366)]
+        TypeNumberNegStyleConstants TypeNumberNegStyle {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(367)]
+        bool TypeNumberShowSep {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(368)]
+        double TypePercentMin {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(369)]
+        double TypePercentMax {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(370)]
+        string TypePercentDecimal {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(371)]
+        short TypePercentDecPlaces {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(372)]
+        TypePercentNegStyleConstants TypePercentNegStyle {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(373)]
+        TypeTextOrientConstants TypeTextOrient {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(374)]
+        string CellTag {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(375)]
+        bool AllowEditOverflow {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(376)]
+        HeaderDisplayConstants ColHeadersAutoText {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(377)]
+        bool ColHeadersShow {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(378)]
+        HeaderDisplayConstants RowHeadersAutoText {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(379)]
+        bool RowHeadersShow {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(380)]
+        TypeLeadingZeroConstants TypePercentLeadingZero {
+            get;
+            set;
+        }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(489)]
+        int SelectionCount {
+            get;
+            set;
+        }
+        
+        /// <summary>
+        /// Column width by column index. The wrapper names no DispId for it; 217 is the one free
+        /// id beside the other indexed properties, which start at 218.
+        /// </summary>
+        [System.Runtime.InteropServices.DispIdAttribute(217)]
+        [System.Runtime.CompilerServices.SpecialNameAttribute()]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        double get_ColWidth(int lCol);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(217)]
+        [System.Runtime.CompilerServices.SpecialNameAttribute()]
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        void set_ColWidth(int lCol, double p1);
     }
 }
