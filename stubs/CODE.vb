@@ -37,9 +37,9 @@ Namespace GaldaNex.Library.Registration
     ''' The user name, company and key that a licence is registered to.
     ''' </summary>
     Public Class RegistrationInfo
-        Public Property UserName As String = ""
-        Public Property CompanyName As String = ""
-        Public Property RegCode As String = ""
+        Public ReadOnly Property UserName As String = ""
+        Public ReadOnly Property CompanyName As String = ""
+        Public ReadOnly Property RegCode As String = ""
     End Class
 
     Public Class License
