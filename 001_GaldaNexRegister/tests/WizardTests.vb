@@ -44,7 +44,7 @@ Public Class WizardTests
     ''' <summary>
     ''' Builds and shows the wizard as Main does, for the trial licence that Main starts.
     ''' </summary>
-    Private Function Open() As frmRegister
+    Private Sub Open()
         VST.MySystem.Culture = CultureInfo.CurrentCulture
         VST.MySystem.UICulture = CultureInfo.CurrentUICulture
         VST.CurrentLicense = New License(VST.CurrentRelease, VST.CurrentEdition)
@@ -52,8 +52,7 @@ Public Class WizardTests
         Form = New frmRegister
         Form.Show()
         Application.DoEvents()
-        Return Form
-    End Function
+    End Sub
 
     ''' <summary>
     ''' The licence refuses every key, so the pages behind the Activate page are reached by moving
