@@ -85,9 +85,11 @@ Namespace GaldaNex.Library.Registration
             Return False
         End Function
 
+        ''' <summary>
+        ''' A trial keeps the empty registration that every new licence starts with.
+        ''' </summary>
         Public Sub NewTrial()
             IsTrial = True
-            _Registration = New RegistrationInfo
         End Sub
 
         ''' <summary>

@@ -36,14 +36,6 @@ Namespace GaldaNex.Library.Email
         Public Property Subject As String
         Public Property Text As String
 
-        Public Shared ReadOnly Property PickupDirectory As String
-            Get
-                Dim folder As String = Environment.GetEnvironmentVariable("GALDANEX_MAIL_PICKUP")
-                If String.IsNullOrEmpty(folder) Then folder = Path.Combine(Path.GetTempPath(), "GaldaNexMail")
-                Return folder
-            End Get
-        End Property
-
         ''' <summary>
         ''' A message that cannot be delivered raises EmailException with the SMTP status code.
         ''' </summary>
@@ -55,11 +47,13 @@ Namespace GaldaNex.Library.Email
                 Next
                 mail.Subject = Subject
                 mail.Body = Text
+                Dim folder As String = Environment.GetEnvironmentVariable("GALDANEX_MAIL_PICKUP")
+                If String.IsNullOrEmpty(folder) Then folder = Path.Combine(Path.GetTempPath(), "GaldaNexMail")
                 Using client As New SmtpClient()
                     client.DeliveryMethod = SmtpDeliveryMethod.SpecifiedPickupDirectory
-                    client.PickupDirectoryLocation = PickupDirectory
+                    client.PickupDirectoryLocation = folder
                     Try
-                        Directory.CreateDirectory(PickupDirectory)
+                        Directory.CreateDirectory(folder)
                         client.Send(mail)
                     Catch ex As SmtpException
                         Throw New EmailException(CInt(ex.StatusCode), ex)
