@@ -41,9 +41,9 @@ Public Module VST
         ' can report the original OS cultures next to the ones the app forces.
         MySystem.UICulture = CultureInfo.CurrentUICulture
         'Set the app culture to french if the os culture is french (temp)
-        If MySystem.UICulture.Name.Substring(0, 2).ToLower = "fr" Then
+        If Left(MySystem.UICulture.Name, 2).ToLower = "fr" Then
             ' Any UI culture whose name starts with "fr", such as fr-CA, maps to fr-FR. Every
-            ' other language gets en-US.
+            ' other language, and the invariant culture with its empty name, gets en-US.
             Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR")
             Thread.CurrentThread.CurrentUICulture = New CultureInfo("fr-FR")
         Else

@@ -72,8 +72,14 @@ Public Class WizardTests
         Return CODE.mainres.GetString(name)
     End Function
 
-    <Fact>
-    Public Sub MainOpensTheWizardOnTheActivatePageForATrial()
+    ''' <summary>
+    ''' A UI culture without a name, which Mono gives when no locale names a language, starts in
+    ''' English too.
+    ''' </summary>
+    <Theory>
+    <InlineData("de-DE")>
+    <InlineData("")>
+    Public Sub MainOpensTheWizardOnTheActivatePageForATrial(ByVal osCulture As String)
         Dim caption As String = Nothing, onActivate As Boolean, user As String = Nothing
         Dim look As EventHandler =
             Sub(sender, e)
@@ -86,14 +92,14 @@ Public Class WizardTests
             End Sub
         AddHandler Application.Idle, look
         Try
-            Thread.CurrentThread.CurrentUICulture = New CultureInfo("de-DE")
+            Thread.CurrentThread.CurrentUICulture = New CultureInfo(osCulture)
             VST.CurrentLicense = New License(VST.CurrentRelease, VST.CurrentEdition)
             VST.Main()
         Finally
             RemoveHandler Application.Idle, look
         End Try
         Assert.Equal("en-US", Thread.CurrentThread.CurrentUICulture.Name)
-        Assert.Equal("de-DE", VST.MySystem.UICulture.Name)
+        Assert.Equal(osCulture, VST.MySystem.UICulture.Name)
         Assert.True(VST.CurrentLicense.IsTrial)
         Assert.True(onActivate)
         Assert.Equal(Strings.GetString("$this.Text") & "1 of 8", caption)
