@@ -260,9 +260,8 @@ Partial Public Class frmRegister
                 If ActivationCanceled() Then Exit Sub
             End If
         Catch ex As GaldaNex.Library.Email.EmailException
-            Dim emailex As GaldaNex.Library.Email.EmailException = CType(ex, GaldaNex.Library.Email.EmailException)
             ' Error 32001 shows the cancelled message. Any other e-mail error only beeps.
-            If emailex.ErrorID = 32001 Then 'Supress failure error message
+            If ex.ErrorID = 32001 Then 'Supress failure error message
                 MsgBox(localres.GetString("register.cancelled"), MsgBoxStyle.Information)
             Else
                 Beep()
@@ -289,7 +288,7 @@ Partial Public Class frmRegister
         ' Captured before Activate runs, so it compares the stored registration with what was
         ' typed. The "registered" message is shown only when the name, company or key differ from
         ' what is already registered.
-        Dim lAbove As Boolean = VST.CurrentLicense.Registration.UserName = Me.txtUserName.Text.Trim _
+        Dim sameAsRegistered As Boolean = VST.CurrentLicense.Registration.UserName = Me.txtUserName.Text.Trim _
        AndAlso VST.CurrentLicense.Registration.CompanyName = Me.txtCompany.Text.Trim AndAlso _
           VST.CurrentLicense.Registration.RegCode = txtCDKey.Text.Trim
 
@@ -302,7 +301,7 @@ Partial Public Class frmRegister
                     Me.txtUserName.Focus()
                 Else
                     VST.CurrentLicense.IsTrial = False
-                    If Not lAbove Then
+                    If Not sameAsRegistered Then
                         MsgBox(GaldaNex.Library.Registration.CODE.mainres.GetString("license.registered") & VST.CurrentLicense.Title & vbCrLf & _
                                                 VST.CurrentLicense.EditionTitle, MsgBoxStyle.Information)
                     End If
@@ -314,7 +313,6 @@ Partial Public Class frmRegister
                 Me.txtUserName.Focus()
             End If
         Catch ex As GaldaNex.Library.Registration.RegistrationException
-            Dim regex As GaldaNex.Library.Registration.RegistrationException = CType(ex, GaldaNex.Library.Registration.RegistrationException)
             Try
                 ' When the current licence throws a RegistrationException, it is replaced by a new
                 ' Trial release, Standard edition licence, and activation is retried with the same
@@ -326,7 +324,7 @@ Partial Public Class frmRegister
                         Me.txtUserName.Focus()
                     Else
                         VST.CurrentLicense.IsTrial = False
-                        If Not lAbove Then
+                        If Not sameAsRegistered Then
                             MsgBox(GaldaNex.Library.Registration.CODE.mainres.GetString("license.registered") & VST.CurrentLicense.ProductName, MsgBoxStyle.Information)
                         End If
                         Return False
@@ -336,13 +334,12 @@ Partial Public Class frmRegister
                     Me.txtUserName.Focus()
                 End If
             Catch ex1 As GaldaNex.Library.Registration.RegistrationException
-                Dim regex1 As GaldaNex.Library.Registration.RegistrationException = CType(ex1, GaldaNex.Library.Registration.RegistrationException)
-                MsgBox(regex1.Comment, MsgBoxStyle.Information)
+                MsgBox(ex1.Comment, MsgBoxStyle.Information)
                 Me.txtUserName.Focus()
             Catch ex1 As Exception
                 ' Shows the first exception's message, not ex1's, for any other failure of the
                 ' retry.
-                MsgBox(regex.Message, MsgBoxStyle.Information)
+                MsgBox(ex.Message, MsgBoxStyle.Information)
             End Try
 
         Catch ex As Exception
