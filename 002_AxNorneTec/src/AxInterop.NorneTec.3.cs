@@ -426,7 +426,7 @@ namespace AxNorneTec
         /// Gets or sets the foreground color used to display text and graphics in an object.
         /// </summary>
         /// <value>
-        /// The color of the fore.
+        /// The foreground color.
         /// </value>
         [ System.ComponentModel.DesignerSerializationVisibility( System.ComponentModel.DesignerSerializationVisibility.Hidden ) ]
         [ System.Runtime.InteropServices.DispIdAttribute( -513 ) ]

@@ -64,7 +64,7 @@ namespace AxNorneTec {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("SaveTabFileU", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return ((bool)(this.ocx.SaveTabFileU(fileName)));
+            return this.ocx.SaveTabFileU(fileName);
         }
         
         /// <summary>
@@ -74,7 +74,7 @@ namespace AxNorneTec {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("ExportToTextFileU", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return ((bool)(this.ocx.ExportToTextFileU(fileName, cellDelim, colDelim, rowDelim, flags, logFile)));
+            return this.ocx.ExportToTextFileU(fileName, cellDelim, colDelim, rowDelim, flags, logFile);
         }
         
         /// <summary>
@@ -84,7 +84,7 @@ namespace AxNorneTec {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("ExportRangeToTextFileU", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return ((bool)(this.ocx.ExportRangeToTextFileU(col, row, col2, row2, fileName, cellDelim, colDelim, rowDelim, flags, logFile)));
+            return this.ocx.ExportRangeToTextFileU(col, row, col2, row2, fileName, cellDelim, colDelim, rowDelim, flags, logFile);
         }
         
         /// <summary>
@@ -106,7 +106,7 @@ namespace AxNorneTec {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_EventEnabled", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return ((bool)(this.ocx.get_EventEnabled(@event)));
+            return this.ocx.get_EventEnabled(@event);
         }
         
         /// <summary>
@@ -116,7 +116,7 @@ namespace AxNorneTec {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("SearchRow", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return ((int)(this.ocx.SearchRow(lRow, lColStart, lColEnd, text, searchFlags)));
+            return this.ocx.SearchRow(lRow, lColStart, lColEnd, text, searchFlags);
         }
         
         /// <summary>
@@ -126,7 +126,7 @@ namespace AxNorneTec {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("SearchCol", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return ((int)(this.ocx.SearchCol(lCol, lRowStart, lRowEnd, text, searchFlags)));
+            return this.ocx.SearchCol(lCol, lRowStart, lRowEnd, text, searchFlags);
         }
         
         /// <summary>
@@ -196,7 +196,7 @@ namespace AxNorneTec {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("GetColFromID", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return ((int)(this.ocx.GetColFromID(colID)));
+            return this.ocx.GetColFromID(colID);
         }
         
         /// <summary>
@@ -216,7 +216,7 @@ namespace AxNorneTec {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("GetCellSpan", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return ((NorneTec.GetCellSpanConstants)(this.ocx.GetCellSpan(lCol, lRow, ref pvColAnchor, ref pvRowAnchor, ref pvNumCols, ref pvNumRows)));
+            return this.ocx.GetCellSpan(lCol, lRow, ref pvColAnchor, ref pvRowAnchor, ref pvNumCols, ref pvNumRows);
         }
         
         /// <summary>
@@ -226,7 +226,7 @@ namespace AxNorneTec {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("AddCellSpan", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return ((bool)(this.ocx.AddCellSpan(lCol, lRow, lNumCols, lNumRows)));
+            return this.ocx.AddCellSpan(lCol, lRow, lNumCols, lNumRows);
         }
         
         /// <summary>
@@ -279,7 +279,7 @@ namespace AxNorneTec {
             // sortKeys and sortKeyOrders pass by ref and are optional, so they may be left as
             // missing values. When they are supplied they are passed straight to the control,
             // which defines the multi-key layout.
-            return ((bool)(this.ocx.Sort(lCol, lRow, lCol2, lRow2, nSortBy, ref sortKeys, ref sortKeyOrders)));
+            return this.ocx.Sort(lCol, lRow, lCol2, lRow2, nSortBy, ref sortKeys, ref sortKeyOrders);
         }
         
         public event _DSpreadEvents_MouseMoveEventHandler MouseMoveEvent;

@@ -2,15 +2,14 @@ namespace NorneTec {
     
     
     /// <summary>
-    /// COM dispinterface for the spreadsheet grid. InterfaceType 2 is
-    /// ComInterfaceType.InterfaceIsIDispatch, so every call goes through IDispatch.Invoke and is
-    /// bound by the DispId on each member, not by the member's position. Members can be reordered
-    /// freely, but a DispId must never change. TypeLibType 4096 is TypeLibTypeFlags.FDispatchable.
+    /// COM dispinterface for the spreadsheet grid. As an IDispatch interface, every call goes
+    /// through IDispatch.Invoke and is bound by the DispId on each member, not by the member's
+    /// position. Members can be reordered freely, but a DispId must never change.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("41F841C2-AE16-11D5-8817-0050DA6EF5E5")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
+    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
     public interface _DSpreadSheet {
         
         /// <summary>
