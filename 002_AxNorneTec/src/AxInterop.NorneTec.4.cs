@@ -641,13 +641,13 @@ namespace AxNorneTec
         /// The get_ and set_ pair stands in for an indexed property keyed by column. Each goes
         /// through the same guard as the other methods, under its own accessor name.
         /// </summary>
-        public virtual void set_ColUserSortIndicator(int lCol, NorneTec.ColUserSortIndicatorConstants param0)
+        public virtual void set_ColUserSortIndicator(int lCol, NorneTec.ColUserSortIndicatorConstants value)
         {
             if ((this.ocx == null))
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("set_ColUserSortIndicator", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.set_ColUserSortIndicator(lCol, param0);
+            this.ocx.set_ColUserSortIndicator(lCol, value);
         }
 
         public virtual NorneTec.ColUserSortIndicatorConstants get_ColUserSortIndicator(int lCol)

@@ -534,11 +534,11 @@ namespace AxNorneTec {
         /// The setter takes a COM picture directly, unlike the getter, which returns a managed
         /// Image. The caller must supply a stdole.StdPicture.
         /// </summary>
-        public virtual void set_TypeCheckPicture(short index, stdole.StdPicture param0) {
+        public virtual void set_TypeCheckPicture(short index, stdole.StdPicture value) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("set_TypeCheckPicture", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.set_TypeCheckPicture(index, param0);
+            this.ocx.set_TypeCheckPicture(index, value);
         }
         
         public virtual System.Drawing.Image get_TypeCheckPicture(short index) {
@@ -554,11 +554,11 @@ namespace AxNorneTec {
         /// The order is stored per index, separately from the key set by set_SortKey. Setting one
         /// does not change the other.
         /// </summary>
-        public virtual void set_SortKeyOrder(short nIndex, NorneTec.SortKeyOrderConstants param0) {
+        public virtual void set_SortKeyOrder(short nIndex, NorneTec.SortKeyOrderConstants value) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("set_SortKeyOrder", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.set_SortKeyOrder(nIndex, param0);
+            this.ocx.set_SortKeyOrder(nIndex, value);
         }
         
         public virtual NorneTec.SortKeyOrderConstants get_SortKeyOrder(short nIndex) {
@@ -571,11 +571,11 @@ namespace AxNorneTec {
         /// <summary>
         /// The key at a given index is independent of the order stored at that index.
         /// </summary>
-        public virtual void set_SortKey(short nIndex, int param0) {
+        public virtual void set_SortKey(short nIndex, int value) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("set_SortKey", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.set_SortKey(nIndex, param0);
+            this.ocx.set_SortKey(nIndex, value);
         }
         
         public virtual int get_SortKey(short nIndex) {
@@ -589,11 +589,11 @@ namespace AxNorneTec {
         /// Heights cross as double here, while the twips conversion helpers use float. Converting
         /// between them may lose precision.
         /// </summary>
-        public virtual void set_RowHeight(int lRow, double param0) {
+        public virtual void set_RowHeight(int lRow, double value) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("set_RowHeight", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.set_RowHeight(lRow, param0);
+            this.ocx.set_RowHeight(lRow, value);
         }
         
         public virtual double get_RowHeight(int lRow) {
@@ -603,11 +603,11 @@ namespace AxNorneTec {
             return this.ocx.get_RowHeight(lRow);
         }
         
-        public virtual void set_MaxTextRowHeight(int lRow, double param0) {
+        public virtual void set_MaxTextRowHeight(int lRow, double value) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("set_MaxTextRowHeight", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.set_MaxTextRowHeight(lRow, param0);
+            this.ocx.set_MaxTextRowHeight(lRow, value);
         }
         
         public virtual double get_MaxTextRowHeight(int lRow) {
@@ -617,11 +617,11 @@ namespace AxNorneTec {
             return this.ocx.get_MaxTextRowHeight(lRow);
         }
         
-        public virtual void set_MaxTextColWidth(int lCol, double param0) {
+        public virtual void set_MaxTextColWidth(int lCol, double value) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("set_MaxTextColWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.set_MaxTextColWidth(lCol, param0);
+            this.ocx.set_MaxTextColWidth(lCol, value);
         }
         
         public virtual double get_MaxTextColWidth(int lCol) {
@@ -635,11 +635,11 @@ namespace AxNorneTec {
         /// Widths cross as double, while TwipsToColWidth and ColWidthToTwips use float. Values
         /// passed between them should be converted explicitly.
         /// </summary>
-        public virtual void set_ColWidth(int lCol, double param0) {
+        public virtual void set_ColWidth(int lCol, double value) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("set_ColWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.set_ColWidth(lCol, param0);
+            this.ocx.set_ColWidth(lCol, value);
         }
         
         public virtual double get_ColWidth(int lCol) {

@@ -91,11 +91,11 @@ namespace AxNorneTec {
         /// Turns a single control event on or off by its flag; get_EventEnabled reads the same
         /// setting back.
         /// </summary>
-        public virtual void set_EventEnabled(NorneTec.EVENTENABLEDConstants @event, bool param0) {
+        public virtual void set_EventEnabled(NorneTec.EVENTENABLEDConstants @event, bool value) {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("set_EventEnabled", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.set_EventEnabled(@event, param0);
+            this.ocx.set_EventEnabled(@event, value);
         }
         
         /// <summary>

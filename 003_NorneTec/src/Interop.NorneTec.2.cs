@@ -30,7 +30,7 @@ namespace NorneTec {
         [System.Runtime.InteropServices.DispIdAttribute(218)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        void set_MaxTextColWidth(int lCol, double p1);
+        void set_MaxTextColWidth(int lCol, double value);
         
         /// <summary>
         /// Indexed by row. Like every get_/set_ pair here, the getter and setter must carry the
@@ -44,7 +44,7 @@ namespace NorneTec {
         [System.Runtime.InteropServices.DispIdAttribute(219)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        void set_MaxTextRowHeight(int lRow, double p1);
+        void set_MaxTextRowHeight(int lRow, double value);
         
         /// <summary>
         /// Getter and setter for one indexed property. Changing the DispId on only one of the two
@@ -58,7 +58,7 @@ namespace NorneTec {
         [System.Runtime.InteropServices.DispIdAttribute(220)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        void set_RowHeight(int lRow, double p1);
+        void set_RowHeight(int lRow, double value);
         
         /// <summary>
         /// Indexed by a short key slot (nIndex), not by a column or row, so this getter and its
@@ -72,7 +72,7 @@ namespace NorneTec {
         [System.Runtime.InteropServices.DispIdAttribute(221)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        void set_SortKey(short nIndex, int p1);
+        void set_SortKey(short nIndex, int value);
         
         /// <summary>
         /// Sort direction for the key slot with the same nIndex used by get_SortKey/set_SortKey.
@@ -86,7 +86,7 @@ namespace NorneTec {
         [System.Runtime.InteropServices.DispIdAttribute(222)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        void set_SortKeyOrder(short nIndex, SortKeyOrderConstants p1);
+        void set_SortKeyOrder(short nIndex, SortKeyOrderConstants value);
         
         /// <summary>
         /// MarshalAs Interface hands the picture across as a COM interface pointer
@@ -104,7 +104,7 @@ namespace NorneTec {
         [System.Runtime.InteropServices.DispIdAttribute(223)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        void set_TypeCheckPicture(short Index, [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Interface)] stdole.StdPicture p1);
+        void set_TypeCheckPicture(short Index, [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Interface)] stdole.StdPicture value);
         
         /// <summary>
         /// Registers a formula function with a fixed parameter count. The bool return reports
@@ -496,7 +496,7 @@ namespace NorneTec {
         [System.Runtime.InteropServices.DispIdAttribute(322)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        void set_ColUserSortIndicator(int lCol, ColUserSortIndicatorConstants p1);
+        void set_ColUserSortIndicator(int lCol, ColUserSortIndicatorConstants value);
         
         [System.Runtime.InteropServices.DispIdAttribute(323)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -906,7 +906,7 @@ namespace NorneTec {
         [System.Runtime.InteropServices.DispIdAttribute(502)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        void set_EventEnabled(EVENTENABLEDConstants Event, bool p1);
+        void set_EventEnabled(EVENTENABLEDConstants Event, bool value);
         
         /// <summary>
         /// The U-suffixed members take the same parameters as their unsuffixed counterparts, so
@@ -2083,6 +2083,6 @@ namespace NorneTec {
         [System.Runtime.InteropServices.DispIdAttribute(217)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        void set_ColWidth(int lCol, double p1);
+        void set_ColWidth(int lCol, double value);
     }
 }
