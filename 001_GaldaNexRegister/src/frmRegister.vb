@@ -1,447 +1,379 @@
 Partial Public Class frmRegister
     Inherits System.Windows.Forms.Form
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
-        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmRegister))
+#Region " Windows Form Designer generated code "
 
-        '
-        'txtEmail
-        '
-        Me.txtEmail.Dock = CType(resources.GetObject("txtEmail.Dock"), System.Windows.Forms.DockStyle)
-        Me.txtEmail.Enabled = CType(resources.GetObject("txtEmail.Enabled"), Boolean)
-        Me.txtEmail.Font = CType(resources.GetObject("txtEmail.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.txtEmail, resources.GetString("txtEmail.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.txtEmail, CType(resources.GetObject("txtEmail.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.txtEmail, resources.GetString("txtEmail.HelpString"))
-        Me.txtEmail.ImeMode = CType(resources.GetObject("txtEmail.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.txtEmail.Location = CType(resources.GetObject("txtEmail.Location"), System.Drawing.Point)
-        Me.txtEmail.MaxLength = CType(resources.GetObject("txtEmail.MaxLength"), Integer)
-        Me.txtEmail.Multiline = CType(resources.GetObject("txtEmail.Multiline"), Boolean)
-        Me.txtEmail.Name = "txtEmail"
-        Me.txtEmail.PasswordChar = CType(resources.GetObject("txtEmail.PasswordChar"), Char)
-        Me.txtEmail.RightToLeft = CType(resources.GetObject("txtEmail.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.txtEmail.ScrollBars = CType(resources.GetObject("txtEmail.ScrollBars"), System.Windows.Forms.ScrollBars)
-        Me.hpWindow.SetShowHelp(Me.txtEmail, CType(resources.GetObject("txtEmail.ShowHelp"), Boolean))
-        Me.txtEmail.Size = CType(resources.GetObject("txtEmail.Size"), System.Drawing.Size)
-        Me.txtEmail.TabIndex = CType(resources.GetObject("txtEmail.TabIndex"), Integer)
-        Me.txtEmail.Text = resources.GetString("txtEmail.Text")
-        Me.txtEmail.TextAlign = CType(resources.GetObject("txtEmail.TextAlign"), System.Windows.Forms.HorizontalAlignment)
-        Me.txtEmail.Visible = CType(resources.GetObject("txtEmail.Visible"), Boolean)
-        Me.txtEmail.WordWrap = CType(resources.GetObject("txtEmail.WordWrap"), Boolean)
-        '
-        'Label25
-        '
-        Me.Label25.AccessibleDescription = resources.GetString("Label25.AccessibleDescription")
-        Me.Label25.AccessibleName = resources.GetString("Label25.AccessibleName")
-        Me.Label25.Anchor = CType(resources.GetObject("Label25.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.Label25.AutoSize = CType(resources.GetObject("Label25.AutoSize"), Boolean)
-        Me.Label25.Dock = CType(resources.GetObject("Label25.Dock"), System.Windows.Forms.DockStyle)
-        Me.Label25.Enabled = CType(resources.GetObject("Label25.Enabled"), Boolean)
-        Me.Label25.Font = CType(resources.GetObject("Label25.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.Label25, resources.GetString("Label25.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.Label25, CType(resources.GetObject("Label25.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.Label25, resources.GetString("Label25.HelpString"))
-        Me.Label25.Image = CType(resources.GetObject("Label25.Image"), System.Drawing.Image)
-        Me.Label25.ImageAlign = CType(resources.GetObject("Label25.ImageAlign"), System.Drawing.ContentAlignment)
-        Me.Label25.ImageIndex = CType(resources.GetObject("Label25.ImageIndex"), Integer)
-        Me.Label25.ImeMode = CType(resources.GetObject("Label25.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.Label25.Location = CType(resources.GetObject("Label25.Location"), System.Drawing.Point)
-        Me.Label25.Name = "Label25"
-        Me.Label25.RightToLeft = CType(resources.GetObject("Label25.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.hpWindow.SetShowHelp(Me.Label25, CType(resources.GetObject("Label25.ShowHelp"), Boolean))
-        Me.Label25.Size = CType(resources.GetObject("Label25.Size"), System.Drawing.Size)
-        Me.Label25.TabIndex = CType(resources.GetObject("Label25.TabIndex"), Integer)
-        Me.Label25.Text = resources.GetString("Label25.Text")
-        Me.Label25.TextAlign = CType(resources.GetObject("Label25.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Label25.Visible = CType(resources.GetObject("Label25.Visible"), Boolean)
-        '
-        'Label6
-        '
-        Me.Label6.AccessibleDescription = resources.GetString("Label6.AccessibleDescription")
-        Me.Label6.AccessibleName = resources.GetString("Label6.AccessibleName")
-        Me.Label6.Anchor = CType(resources.GetObject("Label6.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.Label6.AutoSize = CType(resources.GetObject("Label6.AutoSize"), Boolean)
-        Me.Label6.Dock = CType(resources.GetObject("Label6.Dock"), System.Windows.Forms.DockStyle)
-        Me.Label6.Enabled = CType(resources.GetObject("Label6.Enabled"), Boolean)
-        Me.Label6.Font = CType(resources.GetObject("Label6.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.Label6, resources.GetString("Label6.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.Label6, CType(resources.GetObject("Label6.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.Label6, resources.GetString("Label6.HelpString"))
-        Me.Label6.Image = CType(resources.GetObject("Label6.Image"), System.Drawing.Image)
-        Me.Label6.ImageAlign = CType(resources.GetObject("Label6.ImageAlign"), System.Drawing.ContentAlignment)
-        Me.Label6.ImageIndex = CType(resources.GetObject("Label6.ImageIndex"), Integer)
-        Me.Label6.ImeMode = CType(resources.GetObject("Label6.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.Label6.Location = CType(resources.GetObject("Label6.Location"), System.Drawing.Point)
-        Me.Label6.Name = "Label6"
-        Me.Label6.RightToLeft = CType(resources.GetObject("Label6.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.hpWindow.SetShowHelp(Me.Label6, CType(resources.GetObject("Label6.ShowHelp"), Boolean))
-        Me.Label6.Size = CType(resources.GetObject("Label6.Size"), System.Drawing.Size)
-        Me.Label6.TabIndex = CType(resources.GetObject("Label6.TabIndex"), Integer)
-        Me.Label6.Text = resources.GetString("Label6.Text")
-        Me.Label6.TextAlign = CType(resources.GetObject("Label6.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Label6.Visible = CType(resources.GetObject("Label6.Visible"), Boolean)
-        '
-        'Label4
-        '
-        Me.Label4.AccessibleDescription = resources.GetString("Label4.AccessibleDescription")
-        Me.Label4.AccessibleName = resources.GetString("Label4.AccessibleName")
-        Me.Label4.Anchor = CType(resources.GetObject("Label4.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.Label4.AutoSize = CType(resources.GetObject("Label4.AutoSize"), Boolean)
-        Me.Label4.Dock = CType(resources.GetObject("Label4.Dock"), System.Windows.Forms.DockStyle)
-        Me.Label4.Enabled = CType(resources.GetObject("Label4.Enabled"), Boolean)
-        Me.Label4.Font = CType(resources.GetObject("Label4.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.Label4, resources.GetString("Label4.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.Label4, CType(resources.GetObject("Label4.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.Label4, resources.GetString("Label4.HelpString"))
-        Me.Label4.Image = CType(resources.GetObject("Label4.Image"), System.Drawing.Image)
-        Me.Label4.ImageAlign = CType(resources.GetObject("Label4.ImageAlign"), System.Drawing.ContentAlignment)
-        Me.Label4.ImageIndex = CType(resources.GetObject("Label4.ImageIndex"), Integer)
-        Me.Label4.ImeMode = CType(resources.GetObject("Label4.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.Label4.Location = CType(resources.GetObject("Label4.Location"), System.Drawing.Point)
-        Me.Label4.Name = "Label4"
-        Me.Label4.RightToLeft = CType(resources.GetObject("Label4.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.hpWindow.SetShowHelp(Me.Label4, CType(resources.GetObject("Label4.ShowHelp"), Boolean))
-        Me.Label4.Size = CType(resources.GetObject("Label4.Size"), System.Drawing.Size)
-        Me.Label4.TabIndex = CType(resources.GetObject("Label4.TabIndex"), Integer)
-        Me.Label4.Text = resources.GetString("Label4.Text")
-        Me.Label4.TextAlign = CType(resources.GetObject("Label4.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Label4.Visible = CType(resources.GetObject("Label4.Visible"), Boolean)
-        '
-        'Label3
-        '
-        Me.Label3.AccessibleDescription = resources.GetString("Label3.AccessibleDescription")
-        Me.Label3.AccessibleName = resources.GetString("Label3.AccessibleName")
-        Me.Label3.Anchor = CType(resources.GetObject("Label3.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.Label3.AutoSize = CType(resources.GetObject("Label3.AutoSize"), Boolean)
-        Me.Label3.Dock = CType(resources.GetObject("Label3.Dock"), System.Windows.Forms.DockStyle)
-        Me.Label3.Enabled = CType(resources.GetObject("Label3.Enabled"), Boolean)
-        Me.Label3.Font = CType(resources.GetObject("Label3.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.Label3, resources.GetString("Label3.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.Label3, CType(resources.GetObject("Label3.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.Label3, resources.GetString("Label3.HelpString"))
-        Me.Label3.Image = CType(resources.GetObject("Label3.Image"), System.Drawing.Image)
-        Me.Label3.ImageAlign = CType(resources.GetObject("Label3.ImageAlign"), System.Drawing.ContentAlignment)
-        Me.Label3.ImageIndex = CType(resources.GetObject("Label3.ImageIndex"), Integer)
-        Me.Label3.ImeMode = CType(resources.GetObject("Label3.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.Label3.Location = CType(resources.GetObject("Label3.Location"), System.Drawing.Point)
-        Me.Label3.Name = "Label3"
-        Me.Label3.RightToLeft = CType(resources.GetObject("Label3.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.hpWindow.SetShowHelp(Me.Label3, CType(resources.GetObject("Label3.ShowHelp"), Boolean))
-        Me.Label3.Size = CType(resources.GetObject("Label3.Size"), System.Drawing.Size)
-        Me.Label3.TabIndex = CType(resources.GetObject("Label3.TabIndex"), Integer)
-        Me.Label3.Text = resources.GetString("Label3.Text")
-        Me.Label3.TextAlign = CType(resources.GetObject("Label3.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Label3.Visible = CType(resources.GetObject("Label3.Visible"), Boolean)
-        '
-        'Label2
-        '
-        Me.Label2.AccessibleDescription = resources.GetString("Label2.AccessibleDescription")
-        Me.Label2.AccessibleName = resources.GetString("Label2.AccessibleName")
-        Me.Label2.Anchor = CType(resources.GetObject("Label2.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.Label2.AutoSize = CType(resources.GetObject("Label2.AutoSize"), Boolean)
-        Me.Label2.Dock = CType(resources.GetObject("Label2.Dock"), System.Windows.Forms.DockStyle)
-        Me.Label2.Enabled = CType(resources.GetObject("Label2.Enabled"), Boolean)
-        Me.Label2.Font = CType(resources.GetObject("Label2.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.Label2, resources.GetString("Label2.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.Label2, CType(resources.GetObject("Label2.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.Label2, resources.GetString("Label2.HelpString"))
-        Me.Label2.Image = CType(resources.GetObject("Label2.Image"), System.Drawing.Image)
-        Me.Label2.ImageAlign = CType(resources.GetObject("Label2.ImageAlign"), System.Drawing.ContentAlignment)
-        Me.Label2.ImageIndex = CType(resources.GetObject("Label2.ImageIndex"), Integer)
-        Me.Label2.ImeMode = CType(resources.GetObject("Label2.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.Label2.Location = CType(resources.GetObject("Label2.Location"), System.Drawing.Point)
-        Me.Label2.Name = "Label2"
-        Me.Label2.RightToLeft = CType(resources.GetObject("Label2.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.hpWindow.SetShowHelp(Me.Label2, CType(resources.GetObject("Label2.ShowHelp"), Boolean))
-        Me.Label2.Size = CType(resources.GetObject("Label2.Size"), System.Drawing.Size)
-        Me.Label2.TabIndex = CType(resources.GetObject("Label2.TabIndex"), Integer)
-        Me.Label2.Text = resources.GetString("Label2.Text")
-        Me.Label2.TextAlign = CType(resources.GetObject("Label2.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Label2.Visible = CType(resources.GetObject("Label2.Visible"), Boolean)
-        '
-        'Label1
-        '
-        Me.Label1.AccessibleDescription = resources.GetString("Label1.AccessibleDescription")
-        Me.Label1.AccessibleName = resources.GetString("Label1.AccessibleName")
-        Me.Label1.Anchor = CType(resources.GetObject("Label1.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.Label1.AutoSize = CType(resources.GetObject("Label1.AutoSize"), Boolean)
-        Me.Label1.Dock = CType(resources.GetObject("Label1.Dock"), System.Windows.Forms.DockStyle)
-        Me.Label1.Enabled = CType(resources.GetObject("Label1.Enabled"), Boolean)
-        Me.Label1.Font = CType(resources.GetObject("Label1.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.Label1, resources.GetString("Label1.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.Label1, CType(resources.GetObject("Label1.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.Label1, resources.GetString("Label1.HelpString"))
-        Me.Label1.Image = CType(resources.GetObject("Label1.Image"), System.Drawing.Image)
-        Me.Label1.ImageAlign = CType(resources.GetObject("Label1.ImageAlign"), System.Drawing.ContentAlignment)
-        Me.Label1.ImageIndex = CType(resources.GetObject("Label1.ImageIndex"), Integer)
-        Me.Label1.ImeMode = CType(resources.GetObject("Label1.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.Label1.Location = CType(resources.GetObject("Label1.Location"), System.Drawing.Point)
-        Me.Label1.Name = "Label1"
-        Me.Label1.RightToLeft = CType(resources.GetObject("Label1.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.hpWindow.SetShowHelp(Me.Label1, CType(resources.GetObject("Label1.ShowHelp"), Boolean))
-        Me.Label1.Size = CType(resources.GetObject("Label1.Size"), System.Drawing.Size)
-        Me.Label1.TabIndex = CType(resources.GetObject("Label1.TabIndex"), Integer)
-        Me.Label1.Text = resources.GetString("Label1.Text")
-        Me.Label1.TextAlign = CType(resources.GetObject("Label1.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Label1.Visible = CType(resources.GetObject("Label1.Visible"), Boolean)
-        '
-        'tbpIdentity
-        '
-        Me.tbpIdentity.AccessibleDescription = resources.GetString("tbpIdentity.AccessibleDescription")
-        Me.tbpIdentity.AccessibleName = resources.GetString("tbpIdentity.AccessibleName")
-        Me.tbpIdentity.AutoScroll = CType(resources.GetObject("tbpIdentity.AutoScroll"), Boolean)
-        Me.tbpIdentity.AutoScrollMargin = CType(resources.GetObject("tbpIdentity.AutoScrollMargin"), System.Drawing.Size)
-        Me.tbpIdentity.AutoScrollMinSize = CType(resources.GetObject("tbpIdentity.AutoScrollMinSize"), System.Drawing.Size)
-        Me.tbpIdentity.Controls.Add(Me.Label7)
-        Me.tbpIdentity.Controls.Add(Me.txtFirstName)
-        Me.tbpIdentity.Controls.Add(Me.txtLastName)
-        Me.tbpIdentity.Controls.Add(Me.txtOrganization)
-        Me.tbpIdentity.Controls.Add(Me.txtAddress)
-        Me.tbpIdentity.Controls.Add(Me.txtCity)
-        Me.tbpIdentity.Controls.Add(Me.txtState)
-        Me.tbpIdentity.Controls.Add(Me.txtZipCode)
-        Me.tbpIdentity.Controls.Add(Me.txtCountry)
-        Me.tbpIdentity.Controls.Add(Me.Label8)
-        Me.tbpIdentity.Controls.Add(Me.Label9)
-        Me.tbpIdentity.Controls.Add(Me.Label10)
-        Me.tbpIdentity.Controls.Add(Me.Label12)
-        Me.tbpIdentity.Controls.Add(Me.Label13)
-        Me.tbpIdentity.Controls.Add(Me.Label14)
-        Me.tbpIdentity.Controls.Add(Me.Label15)
-        Me.tbpIdentity.Controls.Add(Me.txtPhone)
-        Me.tbpIdentity.Controls.Add(Me.Label11)
-        Me.tbpIdentity.Enabled = CType(resources.GetObject("tbpIdentity.Enabled"), Boolean)
-        Me.tbpIdentity.Font = CType(resources.GetObject("tbpIdentity.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.tbpIdentity, resources.GetString("tbpIdentity.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.tbpIdentity, CType(resources.GetObject("tbpIdentity.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.tbpIdentity, resources.GetString("tbpIdentity.HelpString"))
-        Me.tbpIdentity.ImeMode = CType(resources.GetObject("tbpIdentity.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.tbpIdentity.Location = CType(resources.GetObject("tbpIdentity.Location"), System.Drawing.Point)
-        Me.tbpIdentity.Name = "tbpIdentity"
-        Me.tbpIdentity.RightToLeft = CType(resources.GetObject("tbpIdentity.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.hpWindow.SetShowHelp(Me.tbpIdentity, CType(resources.GetObject("tbpIdentity.ShowHelp"), Boolean))
-        Me.tbpIdentity.Size = CType(resources.GetObject("tbpIdentity.Size"), System.Drawing.Size)
-        '
-        'Label7
-        '
-        Me.Label7.AccessibleDescription = resources.GetString("Label7.AccessibleDescription")
-        Me.Label7.AccessibleName = resources.GetString("Label7.AccessibleName")
-        Me.Label7.Anchor = CType(resources.GetObject("Label7.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.Label7.AutoSize = CType(resources.GetObject("Label7.AutoSize"), Boolean)
-        Me.Label7.Dock = CType(resources.GetObject("Label7.Dock"), System.Windows.Forms.DockStyle)
-        Me.Label7.Enabled = CType(resources.GetObject("Label7.Enabled"), Boolean)
-        Me.Label7.Font = CType(resources.GetObject("Label7.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.Label7, resources.GetString("Label7.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.Label7, CType(resources.GetObject("Label7.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.Label7, resources.GetString("Label7.HelpString"))
-        Me.Label7.Image = CType(resources.GetObject("Label7.Image"), System.Drawing.Image)
-        Me.Label7.ImageAlign = CType(resources.GetObject("Label7.ImageAlign"), System.Drawing.ContentAlignment)
-        Me.Label7.ImageIndex = CType(resources.GetObject("Label7.ImageIndex"), Integer)
-        Me.Label7.ImeMode = CType(resources.GetObject("Label7.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.Label7.Location = CType(resources.GetObject("Label7.Location"), System.Drawing.Point)
-        Me.Label7.Name = "Label7"
-        Me.Label7.RightToLeft = CType(resources.GetObject("Label7.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.hpWindow.SetShowHelp(Me.Label7, CType(resources.GetObject("Label7.ShowHelp"), Boolean))
-        Me.Label7.Size = CType(resources.GetObject("Label7.Size"), System.Drawing.Size)
-        Me.Label7.TabIndex = CType(resources.GetObject("Label7.TabIndex"), Integer)
-        Me.Label7.Text = resources.GetString("Label7.Text")
-        Me.Label7.TextAlign = CType(resources.GetObject("Label7.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Label7.Visible = CType(resources.GetObject("Label7.Visible"), Boolean)
-        '
-        'txtFirstName
-        '
-        Me.txtFirstName.AccessibleDescription = resources.GetString("txtFirstName.AccessibleDescription")
-        Me.txtFirstName.AccessibleName = resources.GetString("txtFirstName.AccessibleName")
-        Me.txtFirstName.Anchor = CType(resources.GetObject("txtFirstName.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.txtFirstName.AutoSize = CType(resources.GetObject("txtFirstName.AutoSize"), Boolean)
-        Me.txtFirstName.BackgroundImage = CType(resources.GetObject("txtFirstName.BackgroundImage"), System.Drawing.Image)
-        Me.txtFirstName.Dock = CType(resources.GetObject("txtFirstName.Dock"), System.Windows.Forms.DockStyle)
-        Me.txtFirstName.Enabled = CType(resources.GetObject("txtFirstName.Enabled"), Boolean)
-        Me.txtFirstName.Font = CType(resources.GetObject("txtFirstName.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.txtFirstName, resources.GetString("txtFirstName.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.txtFirstName, CType(resources.GetObject("txtFirstName.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.txtFirstName, resources.GetString("txtFirstName.HelpString"))
-        Me.txtFirstName.ImeMode = CType(resources.GetObject("txtFirstName.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.txtFirstName.Location = CType(resources.GetObject("txtFirstName.Location"), System.Drawing.Point)
-        Me.txtFirstName.MaxLength = CType(resources.GetObject("txtFirstName.MaxLength"), Integer)
-        Me.txtFirstName.Multiline = CType(resources.GetObject("txtFirstName.Multiline"), Boolean)
-        Me.txtFirstName.Name = "txtFirstName"
-        Me.txtFirstName.PasswordChar = CType(resources.GetObject("txtFirstName.PasswordChar"), Char)
-        Me.txtFirstName.RightToLeft = CType(resources.GetObject("txtFirstName.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.txtFirstName.ScrollBars = CType(resources.GetObject("txtFirstName.ScrollBars"), System.Windows.Forms.ScrollBars)
-        Me.hpWindow.SetShowHelp(Me.txtFirstName, CType(resources.GetObject("txtFirstName.ShowHelp"), Boolean))
-        Me.txtFirstName.Size = CType(resources.GetObject("txtFirstName.Size"), System.Drawing.Size)
-        Me.txtFirstName.TabIndex = CType(resources.GetObject("txtFirstName.TabIndex"), Integer)
-        Me.txtFirstName.Text = resources.GetString("txtFirstName.Text")
-        Me.txtFirstName.TextAlign = CType(resources.GetObject("txtFirstName.TextAlign"), System.Windows.Forms.HorizontalAlignment)
-        Me.txtFirstName.Visible = CType(resources.GetObject("txtFirstName.Visible"), Boolean)
-        Me.txtFirstName.WordWrap = CType(resources.GetObject("txtFirstName.WordWrap"), Boolean)
-        '
-        'txtLastName
-        '
-        Me.txtLastName.AccessibleDescription = resources.GetString("txtLastName.AccessibleDescription")
-        Me.txtLastName.AccessibleName = resources.GetString("txtLastName.AccessibleName")
-        Me.txtLastName.Anchor = CType(resources.GetObject("txtLastName.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.txtLastName.AutoSize = CType(resources.GetObject("txtLastName.AutoSize"), Boolean)
-        Me.txtLastName.BackgroundImage = CType(resources.GetObject("txtLastName.BackgroundImage"), System.Drawing.Image)
-        Me.txtLastName.Dock = CType(resources.GetObject("txtLastName.Dock"), System.Windows.Forms.DockStyle)
-        Me.txtLastName.Enabled = CType(resources.GetObject("txtLastName.Enabled"), Boolean)
-        Me.txtLastName.Font = CType(resources.GetObject("txtLastName.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.txtLastName, resources.GetString("txtLastName.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.txtLastName, CType(resources.GetObject("txtLastName.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.txtLastName, resources.GetString("txtLastName.HelpString"))
-        Me.txtLastName.ImeMode = CType(resources.GetObject("txtLastName.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.txtLastName.Location = CType(resources.GetObject("txtLastName.Location"), System.Drawing.Point)
-        Me.txtLastName.MaxLength = CType(resources.GetObject("txtLastName.MaxLength"), Integer)
-        Me.txtLastName.Multiline = CType(resources.GetObject("txtLastName.Multiline"), Boolean)
-        Me.txtLastName.Name = "txtLastName"
-        Me.txtLastName.PasswordChar = CType(resources.GetObject("txtLastName.PasswordChar"), Char)
-        Me.txtLastName.RightToLeft = CType(resources.GetObject("txtLastName.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.txtLastName.ScrollBars = CType(resources.GetObject("txtLastName.ScrollBars"), System.Windows.Forms.ScrollBars)
-        Me.hpWindow.SetShowHelp(Me.txtLastName, CType(resources.GetObject("txtLastName.ShowHelp"), Boolean))
-        Me.txtLastName.Size = CType(resources.GetObject("txtLastName.Size"), System.Drawing.Size)
-        Me.txtLastName.TabIndex = CType(resources.GetObject("txtLastName.TabIndex"), Integer)
-        Me.txtLastName.Text = resources.GetString("txtLastName.Text")
-        Me.txtLastName.TextAlign = CType(resources.GetObject("txtLastName.TextAlign"), System.Windows.Forms.HorizontalAlignment)
-        Me.txtLastName.Visible = CType(resources.GetObject("txtLastName.Visible"), Boolean)
-        Me.txtLastName.WordWrap = CType(resources.GetObject("txtLastName.WordWrap"), Boolean)
-        '
-        'txtOrganization
-        '
-        Me.txtOrganization.AccessibleDescription = resources.GetString("txtOrganization.AccessibleDescription")
-        Me.txtOrganization.AccessibleName = resources.GetString("txtOrganization.AccessibleName")
-        Me.txtOrganization.Anchor = CType(resources.GetObject("txtOrganization.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.txtOrganization.AutoSize = CType(resources.GetObject("txtOrganization.AutoSize"), Boolean)
-        Me.txtOrganization.BackgroundImage = CType(resources.GetObject("txtOrganization.BackgroundImage"), System.Drawing.Image)
-        Me.txtOrganization.Dock = CType(resources.GetObject("txtOrganization.Dock"), System.Windows.Forms.DockStyle)
-        Me.txtOrganization.Enabled = CType(resources.GetObject("txtOrganization.Enabled"), Boolean)
-        Me.txtOrganization.Font = CType(resources.GetObject("txtOrganization.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.txtOrganization, resources.GetString("txtOrganization.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.txtOrganization, CType(resources.GetObject("txtOrganization.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.txtOrganization, resources.GetString("txtOrganization.HelpString"))
-        Me.txtOrganization.ImeMode = CType(resources.GetObject("txtOrganization.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.txtOrganization.Location = CType(resources.GetObject("txtOrganization.Location"), System.Drawing.Point)
-        Me.txtOrganization.MaxLength = CType(resources.GetObject("txtOrganization.MaxLength"), Integer)
-        Me.txtOrganization.Multiline = CType(resources.GetObject("txtOrganization.Multiline"), Boolean)
-        Me.txtOrganization.Name = "txtOrganization"
-        Me.txtOrganization.PasswordChar = CType(resources.GetObject("txtOrganization.PasswordChar"), Char)
-        Me.txtOrganization.RightToLeft = CType(resources.GetObject("txtOrganization.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.txtOrganization.ScrollBars = CType(resources.GetObject("txtOrganization.ScrollBars"), System.Windows.Forms.ScrollBars)
-        Me.hpWindow.SetShowHelp(Me.txtOrganization, CType(resources.GetObject("txtOrganization.ShowHelp"), Boolean))
-        Me.txtOrganization.Size = CType(resources.GetObject("txtOrganization.Size"), System.Drawing.Size)
-        Me.txtOrganization.TabIndex = CType(resources.GetObject("txtOrganization.TabIndex"), Integer)
-        Me.txtOrganization.Text = resources.GetString("txtOrganization.Text")
-        Me.txtOrganization.TextAlign = CType(resources.GetObject("txtOrganization.TextAlign"), System.Windows.Forms.HorizontalAlignment)
-        Me.txtOrganization.Visible = CType(resources.GetObject("txtOrganization.Visible"), Boolean)
-        Me.txtOrganization.WordWrap = CType(resources.GetObject("txtOrganization.WordWrap"), Boolean)
-        '
-        'txtAddress
-        '
-        Me.txtAddress.AccessibleDescription = resources.GetString("txtAddress.AccessibleDescription")
-        Me.txtAddress.AccessibleName = resources.GetString("txtAddress.AccessibleName")
-        Me.txtAddress.Anchor = CType(resources.GetObject("txtAddress.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.txtAddress.AutoSize = CType(resources.GetObject("txtAddress.AutoSize"), Boolean)
-        Me.txtAddress.BackgroundImage = CType(resources.GetObject("txtAddress.BackgroundImage"), System.Drawing.Image)
-        Me.txtAddress.Dock = CType(resources.GetObject("txtAddress.Dock"), System.Windows.Forms.DockStyle)
-        Me.txtAddress.Enabled = CType(resources.GetObject("txtAddress.Enabled"), Boolean)
-        Me.txtAddress.Font = CType(resources.GetObject("txtAddress.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.txtAddress, resources.GetString("txtAddress.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.txtAddress, CType(resources.GetObject("txtAddress.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.txtAddress, resources.GetString("txtAddress.HelpString"))
-        Me.txtAddress.ImeMode = CType(resources.GetObject("txtAddress.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.txtAddress.Location = CType(resources.GetObject("txtAddress.Location"), System.Drawing.Point)
-        Me.txtAddress.MaxLength = CType(resources.GetObject("txtAddress.MaxLength"), Integer)
-        Me.txtAddress.Multiline = CType(resources.GetObject("txtAddress.Multiline"), Boolean)
-        Me.txtAddress.Name = "txtAddress"
-        Me.txtAddress.PasswordChar = CType(resources.GetObject("txtAddress.PasswordChar"), Char)
-        Me.txtAddress.RightToLeft = CType(resources.GetObject("txtAddress.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.txtAddress.ScrollBars = CType(resources.GetObject("txtAddress.ScrollBars"), System.Windows.Forms.ScrollBars)
-        Me.hpWindow.SetShowHelp(Me.txtAddress, CType(resources.GetObject("txtAddress.ShowHelp"), Boolean))
-        Me.txtAddress.Size = CType(resources.GetObject("txtAddress.Size"), System.Drawing.Size)
-        Me.txtAddress.TabIndex = CType(resources.GetObject("txtAddress.TabIndex"), Integer)
-        Me.txtAddress.Text = resources.GetString("txtAddress.Text")
-        Me.txtAddress.TextAlign = CType(resources.GetObject("txtAddress.TextAlign"), System.Windows.Forms.HorizontalAlignment)
-        Me.txtAddress.Visible = CType(resources.GetObject("txtAddress.Visible"), Boolean)
-        Me.txtAddress.WordWrap = CType(resources.GetObject("txtAddress.WordWrap"), Boolean)
-        '
-        'txtCity
-        '
-        Me.txtCity.AccessibleDescription = resources.GetString("txtCity.AccessibleDescription")
-        Me.txtCity.AccessibleName = resources.GetString("txtCity.AccessibleName")
-        Me.txtCity.Anchor = CType(resources.GetObject("txtCity.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.txtCity.AutoSize = CType(resources.GetObject("txtCity.AutoSize"), Boolean)
-        Me.txtCity.BackgroundImage = CType(resources.GetObject("txtCity.BackgroundImage"), System.Drawing.Image)
-        Me.txtCity.Dock = CType(resources.GetObject("txtCity.Dock"), System.Windows.Forms.DockStyle)
-        Me.txtCity.Enabled = CType(resources.GetObject("txtCity.Enabled"), Boolean)
-        Me.txtCity.Font = CType(resources.GetObject("txtCity.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.txtCity, resources.GetString("txtCity.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.txtCity, CType(resources.GetObject("txtCity.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.txtCity, resources.GetString("txtCity.HelpString"))
-        Me.txtCity.ImeMode = CType(resources.GetObject("txtCity.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.txtCity.Location = CType(resources.GetObject("txtCity.Location"), System.Drawing.Point)
-        Me.txtCity.MaxLength = CType(resources.GetObject("txtCity.MaxLength"), Integer)
-        Me.txtCity.Multiline = CType(resources.GetObject("txtCity.Multiline"), Boolean)
-        Me.txtCity.Name = "txtCity"
-        Me.txtCity.PasswordChar = CType(resources.GetObject("txtCity.PasswordChar"), Char)
-        Me.txtCity.RightToLeft = CType(resources.GetObject("txtCity.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.txtCity.ScrollBars = CType(resources.GetObject("txtCity.ScrollBars"), System.Windows.Forms.ScrollBars)
-        Me.hpWindow.SetShowHelp(Me.txtCity, CType(resources.GetObject("txtCity.ShowHelp"), Boolean))
-        Me.txtCity.Size = CType(resources.GetObject("txtCity.Size"), System.Drawing.Size)
-        Me.txtCity.TabIndex = CType(resources.GetObject("txtCity.TabIndex"), Integer)
-        Me.txtCity.Text = resources.GetString("txtCity.Text")
-        Me.txtCity.TextAlign = CType(resources.GetObject("txtCity.TextAlign"), System.Windows.Forms.HorizontalAlignment)
-        Me.txtCity.Visible = CType(resources.GetObject("txtCity.Visible"), Boolean)
-        Me.txtCity.WordWrap = CType(resources.GetObject("txtCity.WordWrap"), Boolean)
-        '
-        'txtState
-        '
-        Me.txtState.AccessibleDescription = resources.GetString("txtState.AccessibleDescription")
-        Me.txtState.AccessibleName = resources.GetString("txtState.AccessibleName")
-        Me.txtState.Anchor = CType(resources.GetObject("txtState.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.txtState.AutoSize = CType(resources.GetObject("txtState.AutoSize"), Boolean)
-        Me.txtState.BackgroundImage = CType(resources.GetObject("txtState.BackgroundImage"), System.Drawing.Image)
-        Me.txtState.Dock = CType(resources.GetObject("txtState.Dock"), System.Windows.Forms.DockStyle)
-        Me.txtState.Enabled = CType(resources.GetObject("txtState.Enabled"), Boolean)
-        Me.txtState.Font = CType(resources.GetObject("txtState.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.txtState, resources.GetString("txtState.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.txtState, CType(resources.GetObject("txtState.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.txtState, resources.GetString("txtState.HelpString"))
-        Me.txtState.ImeMode = CType(resources.GetObject("txtState.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.txtState.Location = CType(resources.GetObject("txtState.Location"), System.Drawing.Point)
-        Me.txtState.MaxLength = CType(resources.GetObject("txtState.MaxLength"), Integer)
-        Me.txtState.Multiline = CType(resources.GetObject("txtState.Multiline"), Boolean)
-        Me.txtState.Name = "txtState"
-        Me.txtState.PasswordChar = CType(resources.GetObject("txtState.PasswordChar"), Char)
-        Me.txtState.RightToLeft = CType(resources.GetObject("txtState.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.txtState.ScrollBars = CType(resources.GetObject("txtState.ScrollBars"), System.Windows.Forms.ScrollBars)
-        Me.hpWindow.SetShowHelp(Me.txtState, CType(resources.GetObject("txtState.ShowHelp"), Boolean))
-        Me.txtState.Size = CType(resources.GetObject("txtState.Size"), System.Drawing.Size)
-        Me.txtState.TabIndex = CType(resources.GetObject("txtState.TabIndex"), Integer)
-        Me.txtState.Text = resources.GetString("txtState.Text")
-        Me.txtState.TextAlign = CType(resources.GetObject("txtState.TextAlign"), System.Windows.Forms.HorizontalAlignment)
-        Me.txtState.Visible = CType(resources.GetObject("txtState.Visible"), Boolean)
-        Me.txtState.WordWrap = CType(resources.GetObject("txtState.WordWrap"), Boolean)
-        '
-        'txtZipCode
-        '
-        Me.txtZipCode.AccessibleDescription = resources.GetString("txtZipCode.AccessibleDescription")
-        Me.txtZipCode.AccessibleName = resources.GetString("txtZipCode.AccessibleName")
-        Me.txtZipCode.Anchor = CType(resources.GetObject("txtZipCode.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.txtZipCode.AutoSize = CType(resources.GetObject("txtZipCode.AutoSize"), Boolean)
-        Me.txtZipCode.BackgroundImage = CType(resources.GetObject("txtZipCode.BackgroundImage"), System.Drawing.Image)
-        Me.txtZipCode.Dock = CType(resources.GetObject("txtZipCode.Dock"), System.Windows.Forms.DockStyle)
-        Me.txtZipCode.Enabled = CType(resources.GetObject("txtZipCode.Enabled"), Boolean)
-        Me.txtZipCode.Font = CType(resources.GetObject("txtZipCode.Font"), System.Drawing.Font)
-        Me.hpWindow.SetHelpKeyword(Me.txtZipCode, resources.GetString("txtZipCode.HelpKeyword"))
-        Me.hpWindow.SetHelpNavigator(Me.txtZipCode, CType(resources.GetObject("txtZipCode.HelpNavigator"), System.Windows.Forms.HelpNavigator))
-        Me.hpWindow.SetHelpString(Me.txtZipCode, resources.GetString("txtZipCode.HelpString"))
-        Me.txtZipCode.ImeMode = CType(resources.GetObject("txtZipCode.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.txtZipCode.Location = CType(resources.GetObject("txtZipCode.Location"), System.Drawing.Point)
-        Me.txtZipCode.MaxLength = CType(resources.GetObject("txtZipCode.MaxLength"), Integer)
-        Me.txtZipCode.Multiline = CType(resources.GetObject("txtZipCode.Multiline"), Boolean)
-        Me.txtZipCode.Name = "txtZipCode"
-        Me.txtZipCode.PasswordChar = CType(resources.GetObject("txtZipCode.PasswordChar"), Char)
-        Me.txtZipCode.RightToLeft = CType(resources.GetObject("txtZipCode.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.txtZipCode.ScrollBars = CType(resources.GetObject("txtZipCode.ScrollBars"), System.Windows.Forms.ScrollBars)
+    Friend WithEvents cmdNext As System.Windows.Forms.Button
+    Friend WithEvents cmdBack As System.Windows.Forms.Button
+    Friend WithEvents tabWizard As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents txtFirstName As System.Windows.Forms.TextBox
+    Friend WithEvents txtLastName As System.Windows.Forms.TextBox
+    Friend WithEvents txtOrganization As System.Windows.Forms.TextBox
+    Friend WithEvents txtCity As System.Windows.Forms.TextBox
+    Friend WithEvents txtState As System.Windows.Forms.TextBox
+    Friend WithEvents txtZipCode As System.Windows.Forms.TextBox
+    Friend WithEvents txtCountry As System.Windows.Forms.TextBox
+    Friend WithEvents txtAddress As System.Windows.Forms.TextBox
+    Friend WithEvents txtPhone As System.Windows.Forms.TextBox
+    Friend WithEvents tbpHear As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents tbpActivity As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents tbpJocFunction As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents tbpUsing As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents tbpRegister As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Public WithEvents txtCompany As System.Windows.Forms.TextBox
+    Public WithEvents txtUserName As System.Windows.Forms.TextBox
+    Friend WithEvents tbpActivate As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents chkSendRegistration As System.Windows.Forms.CheckBox
+    Public WithEvents txtCDKey As System.Windows.Forms.TextBox
+    Friend WithEvents txtEmail As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents tbpIdentity As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton14 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton16 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton17 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton18 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton19 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton20 As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton15 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton21 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton22 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton23 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton24 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton25 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton26 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton27 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton28 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton29 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton32 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton36 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
+    Friend WithEvents tbpFinish As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents hpWindow As System.Windows.Forms.HelpProvider
+    Friend WithEvents cmdFinish As System.Windows.Forms.Button
+    Friend WithEvents cmdPurchasing As System.Windows.Forms.Button
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        localres = New System.Resources.ResourceManager(GetType(frmRegister))
     End Sub
+
+#End Region
+
+    Private localres As System.Resources.ResourceManager
+    Private m_Text As String
+    Private Sub frmRegister_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        System.Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
+        ' The base caption is kept once so the page counter is not appended again on every move.
+        ' With the third of six tabs active it reads the base text, "3", the "wizard.of" text,
+        ' then "6".
+        m_Text = MyBase.Text
+        MyBase.Text = m_Text & (tabWizard.ActiveTab.Index + 1).ToString & localres.GetString("wizard.of") & tabWizard.Tabs.Count.ToString
+        Try
+            ' A trial licence fills in only the Windows logon name. A registered licence fills in
+            ' all three activation fields. Any error only beeps and the form still opens.
+            If VST.CurrentLicense.IsTrial Then
+                Me.txtUserName.Text = System.Environment.UserName
+            Else
+                Me.txtUserName.Text = VST.CurrentLicense.Registration.UserName
+                Me.txtCompany.Text = VST.CurrentLicense.Registration.CompanyName
+                Me.txtCDKey.Text = VST.CurrentLicense.Registration.RegCode
+            End If
+        Catch ex As Exception
+            Beep()
+        End Try
+
+    End Sub
+
+    Private Sub frmRegister_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        ' Runs on every activation, so returning to the form puts the caret back in the user name.
+        Me.txtUserName.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' One handler serves both buttons. Only forward moves are validated, and Back never is.
+    ''' </summary>
+    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click, cmdBack.Click
+        With tabWizard.SelectedTab
+            If sender Is cmdNext Then
+                'activation tab
+                If .TabPage Is tbpActivate Then
+                    If ActivationCanceled() Then Exit Sub
+                ElseIf .TabPage Is tbpRegister Then
+                    If FieldIsEmpty(txtEmail) Then Exit Sub
+                ' Survey pages need at least one ticked option before moving on.
+                ElseIf .TabPage Is tbpHear OrElse .TabPage Is tbpActivity OrElse .TabPage Is tbpJocFunction OrElse .TabPage Is tbpUsing Then
+                    If CheckAtLeastOne(.TabPage) Then Exit Sub
+                End If
+
+                .TabControl.PerformAction(Infragistics.Win.UltraWinTabControl.UltraTabControlAction.ActivateNextTab)
+            Else
+                .TabControl.PerformAction(Infragistics.Win.UltraWinTabControl.UltraTabControlAction.ActivatePreviousTab)
+            End If
+        End With
+        MyBase.Text = m_Text & (tabWizard.ActiveTab.Index + 1).ToString & localres.GetString("wizard.of") & tabWizard.Tabs.Count.ToString
+
+    End Sub
+
+    Private Sub tabWizard_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles tabWizard.SelectedTabChanged
+        With tabWizard.SelectedTab
+            ' Next is hidden on the last tab, Back is disabled on the first, and the
+            ' send-registration box shows only on the first tab.
+            cmdNext.Visible = (.Index + 1) < .TabControl.Tabs.Count
+            cmdBack.Enabled = .Index > 0
+            chkSendRegistration.Visible = .Index = 0
+        End With
+    End Sub
+
+    Private Sub cmdPurchasing_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPurchasing.Click
+        Try
+            System.Diagnostics.Process.Start("http://www.vendor.example/purchasing.htm")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono cannot open an address by itself: the desktop's opener is asked directly.
+            System.Diagnostics.Process.Start("xdg-open", "http://www.vendor.example/purchasing.htm")
+        End Try
+    End Sub
+    Private Sub chkSendRegistration_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSendRegistration.CheckedChanged
+        ' Next is shown only when registration is to be sent. Otherwise the user finishes from the
+        ' first tab.
+        cmdNext.Visible = chkSendRegistration.Checked
+    End Sub
+
+    Private Sub cmdFinish_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdFinish.Click
+        Try
+            Dim tmsg As String
+            If Me.chkSendRegistration.Checked Then
+                ' A Standard release is sent as "registration" and any other release as "upgrade".
+                If VST.CurrentLicense.Release = GaldaNex.Library.Registration.CODE.VSTRelease.Standard Then
+                    tmsg &= "Subscribe " & Me.txtEmail.Text.Trim & " registration" & vbCrLf
+                Else
+                    tmsg &= "Subscribe " & Me.txtEmail.Text.Trim & " upgrade" & vbCrLf
+                End If
+                tmsg &= "--- GaldaNex Product Registration ---" & vbCrLf & vbCrLf
+
+                tmsg &= VST.GetUserInfo() & vbCrLf
+                tmsg &= New String("-"c, 30) & vbCrLf
+                tmsg &= vbCrLf
+                tmsg &= "Email: " & Me.txtEmail.Text & vbCrLf
+                tmsg &= "First name: " & Me.txtFirstName.Text & vbCrLf
+                tmsg &= "Last name: " & Me.txtLastName.Text & vbCrLf
+                tmsg &= "Organization: " & Me.txtOrganization.Text & vbCrLf
+                tmsg &= "Address: " & Me.txtAddress.Text & vbCrLf
+                tmsg &= "City: " & Me.txtCity.Text & vbCrLf
+                tmsg &= "State or province: " & Me.txtState.Text & vbCrLf
+                tmsg &= "Zip or potal code: " & Me.txtZipCode.Text & vbCrLf
+                tmsg &= "Country: " & Me.txtCountry.Text & vbCrLf
+                tmsg &= "Phone: " & Me.txtPhone.Text & vbCrLf
+
+                Dim tab As Infragistics.Win.UltraWinTabControl.UltraTab
+                Dim ctrl As System.Windows.Forms.Control
+                For Each tab In Me.tabWizard.Tabs
+                    ' Only tabs with a Tag are written out as survey sections. A checked box or
+                    ' radio button gets "X" and an unchecked one gets an empty value.
+                    If Not tab.Tag Is Nothing Then
+                        tmsg &= New String("-"c, 20) & vbCrLf
+                        tmsg &= tab.Text & vbCrLf
+                        For Each ctrl In tab.TabPage.Controls
+                            If TypeOf ctrl Is CheckBox Then
+                                tmsg &= ctrl.Text & ": " & IIf(CType(ctrl, CheckBox).Checked, "X", "").ToString & vbCrLf
+                            ElseIf TypeOf ctrl Is RadioButton Then
+                                tmsg &= ctrl.Text & ": " & IIf(CType(ctrl, RadioButton).Checked, "X", "").ToString & vbCrLf
+                            End If
+                        Next
+                    End If
+                Next
+                Dim msg As New GaldaNex.Library.Email.Message
+                With msg
+                    .Recipients.Add("register@vendor.example", "GaldaNex Computing, Inc.", GaldaNex.Library.Email.VST.RecipientType.To)
+                    .Subject = "GaldaNex Product Registration"
+                    .Text = tmsg
+                    .Send()
+                End With
+            Else
+                ' Without a registration to send, Finish performs the activation itself. On
+                ' failure the form stays open.
+                If ActivationCanceled() Then Exit Sub
+            End If
+        Catch ex As GaldaNex.Library.Email.EmailException
+            ' Error 32001 shows the cancelled message. Any other e-mail error only beeps.
+            If ex.ErrorID = 32001 Then 'Supress failure error message
+                MsgBox(localres.GetString("register.cancelled"), MsgBoxStyle.Information)
+            Else
+                Beep()
+            End If
+        Catch ex As Exception
+            Beep()
+        End Try
+        ' Every path that reaches here returns OK, even when sending failed. Only a failed
+        ' activation exits earlier.
+        Me.DialogResult = DialogResult.OK
+        Me.Close()
+
+    End Sub
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+        If chkSendRegistration.Checked Then
+            ' The cancelled message is shown only when the user had chosen to send a registration.
+            MsgBox(localres.GetString("register.cancelled"), MsgBoxStyle.Information)
+        End If
+        Me.Close()
+    End Sub
+
+    Private Function ActivationCanceled() As Boolean
+        System.Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
+        ' Captured before Activate runs, so it compares the stored registration with what was
+        ' typed. The "registered" message is shown only when the name, company or key differ from
+        ' what is already registered.
+        Dim sameAsRegistered As Boolean = VST.CurrentLicense.Registration.UserName = Me.txtUserName.Text.Trim _
+       AndAlso VST.CurrentLicense.Registration.CompanyName = Me.txtCompany.Text.Trim AndAlso _
+          VST.CurrentLicense.Registration.RegCode = txtCDKey.Text.Trim
+
+        Try
+            If VST.CurrentLicense.Activate(Me.txtUserName.Text.Trim, Me.txtCompany.Text.Trim, Me.txtCDKey.Text.Trim) Then
+                ' Activate can return True for an expired licence. That is treated as a failure
+                ' and IsTrial is left unchanged.
+                If VST.CurrentLicense.Expired Then
+                    MsgBox(GaldaNex.Library.Registration.CODE.mainres.GetString("license.expired"), MsgBoxStyle.Critical)
+                    Me.txtUserName.Focus()
+                Else
+                    VST.CurrentLicense.IsTrial = False
+                    If Not sameAsRegistered Then
+                        MsgBox(GaldaNex.Library.Registration.CODE.mainres.GetString("license.registered") & VST.CurrentLicense.Title & vbCrLf & _
+                                                VST.CurrentLicense.EditionTitle, MsgBoxStyle.Information)
+                    End If
+                    ' False lets the wizard move to the next tab or lets Finish close the form.
+                    Return False
+                End If
+            Else
+                MsgBox(GaldaNex.Library.Registration.CODE.mainres.GetString("license.invalid"), MsgBoxStyle.Critical)
+                Me.txtUserName.Focus()
+            End If
+        Catch ex As GaldaNex.Library.Registration.RegistrationException
+            Try
+                ' When the current licence throws a RegistrationException, it is replaced by a new
+                ' Trial release, Standard edition licence, and activation is retried with the same
+                ' trimmed values.
+                VST.CurrentLicense = New GaldaNex.Library.Registration.License(GaldaNex.Library.Registration.CODE.VSTRelease.Trial, GaldaNex.Library.Registration.CODE.VSTEdition.Standard)
+                If VST.CurrentLicense.Activate(Me.txtUserName.Text.Trim, Me.txtCompany.Text.Trim, Me.txtCDKey.Text.Trim) Then
+                    If VST.CurrentLicense.Expired Then
+                        MsgBox(GaldaNex.Library.Registration.CODE.mainres.GetString("license.expired"), MsgBoxStyle.Critical)
+                        Me.txtUserName.Focus()
+                    Else
+                        VST.CurrentLicense.IsTrial = False
+                        If Not sameAsRegistered Then
+                            MsgBox(GaldaNex.Library.Registration.CODE.mainres.GetString("license.registered") & VST.CurrentLicense.ProductName, MsgBoxStyle.Information)
+                        End If
+                        Return False
+                    End If
+                Else
+                    MsgBox(GaldaNex.Library.Registration.CODE.mainres.GetString("license.invalid"), MsgBoxStyle.Critical)
+                    Me.txtUserName.Focus()
+                End If
+            Catch ex1 As GaldaNex.Library.Registration.RegistrationException
+                MsgBox(ex1.Comment, MsgBoxStyle.Information)
+                Me.txtUserName.Focus()
+            Catch ex1 As Exception
+                ' Shows the first exception's message, not ex1's, for any other failure of the
+                ' retry.
+                MsgBox(ex.Message, MsgBoxStyle.Information)
+            End Try
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+
+        ' True means activation did not succeed. Next then stays on the tab and Finish leaves the
+        ' form open.
+        Return True
+    End Function
+
+    Private Function FieldIsEmpty(ByVal txt As System.Windows.Forms.TextBox) As Boolean
+        ' Text made only of spaces counts as empty. When the field is filled the function returns
+        ' the Boolean default, False.
+        If txt.Text.Trim = "" Then
+            MsgBox(localres.GetString("field.empty"), MsgBoxStyle.Information)
+            txt.Focus()
+            Return True
+        End If
+    End Function
+    ''' <summary>
+    ''' Returns True, which blocks Next, when no check box or radio button is checked. Only direct
+    ''' children of the page are checked.
+    ''' </summary>
+    Private Function CheckAtLeastOne(ByVal tbp As Infragistics.Win.UltraWinTabControl.UltraTabPageControl) As Boolean
+        Dim ctrl As System.Windows.Forms.Control
+        For Each ctrl In tbp.Controls
+            If TypeOf ctrl Is CheckBox AndAlso CType(ctrl, CheckBox).Checked Then
+                Return False
+            ElseIf TypeOf ctrl Is RadioButton AndAlso CType(ctrl, RadioButton).Checked Then
+                Return False
+            End If
+        Next
+        MsgBox(localres.GetString("field.check"), MsgBoxStyle.Information)
+        Return True
+    End Function
 End Class
