@@ -1,988 +1,375 @@
-namespace AxNorneTec
-{
-    public partial class AxfpSpread : System.Windows.Forms.AxHost
-    {
-        /// <summary>
-        /// This partial class forwards each property to ocx. DataSource is the only one here that
-        /// does not throw before the component exists. Its value is kept in axDataSource, so the
-        /// getter reports what was last assigned through this wrapper, not what the component now
-        /// holds. It also lacks the Hidden serialization attribute that every other property here
-        /// carries.
-        /// </summary>
-        [System.Runtime.InteropServices.DispIdAttribute(35)]
-        public virtual msdatasrc.DataSource DataSource
-        {
-            get
-            {
-                // This reads the cached field and never ocx, so it works while ocx is null. It
-                // returns null if nothing has been assigned yet.
-                return this.axDataSource;
-            }
-            set
-            {
-                // The value is cached before the forwarding test, so the assignment is kept even
-                // when it cannot be passed on below.
-                this.axDataSource = value;
-                // The value is forwarded only when ocx is set and PropsValid() returns true. In
-                // any other state it lives only in axDataSource. Testing ocx first means
-                // PropsValid() is consulted only once ocx is set.
-                if ((this.ocx != null) && this.PropsValid())
-                {
-                    // The same reference is handed on, so assigning null here also passes null to
-                    // the component.
-                    this.ocx.DataSource = value;
-                }
-            }
-        }
+namespace AxNorneTec {
+    using NorneTec;
+    using System.Windows.Forms;
+    using System;
+    using System.Runtime.InteropServices;
+    using System.ComponentModel;
+    
+    
+    /// <summary>
+    ///A FarPoint Spread OCX can display and edit data, organized into rows and columns, as a planar grid.
+    ///</summary>
+    [AxHost.ClsidAttribute("{41f841c0-ae16-11d5-8817-0050da6ef5e5}")]
+    [DefaultEvent("Advance")]
+    [DesignTimeVisible(true)]
+    public partial class AxfpSpread : AxHost {
         
         /// <summary>
-        /// From here on, every property throws InvalidActiveXStateException while ocx is null, on
-        /// both get and set. Hidden keeps the designer from writing these values into generated
-        /// code, so set them in code once the control has been created. Each DispId ties the
-        /// property to the component member with that number and has to keep matching the
-        /// component.
+        /// Script-prefixed events sit alongside matching plain events such as PrintAbort and
+        /// LeaveRow, and each has its own handler type.
         /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(36)]
-        public virtual bool DAutoCellTypes
-        {
-            get
-            {
-                // The null test is repeated in the getter and the setter so the exception names
-                // the property and says whether a get or a set failed.
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DAutoCellTypes", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                // Nothing is cached here, so every read is a call into the component.
-                return this.ocx.DAutoCellTypes;
-            }
-            set
-            {
-                // Unlike DataSource, a set made while ocx is null is not remembered. It throws and
-                // the value is lost.
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DAutoCellTypes", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.DAutoCellTypes = value;
-            }
-        }
+        public event _DSpreadEvents_ScriptPrintAbortEventHandler ScriptPrintAbort;
         
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(37)]
-        public virtual bool DAutoFill
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DAutoFill", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.DAutoFill;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DAutoFill", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.DAutoFill = value;
-            }
-        }
+        public event _DSpreadEvents_ScriptLeaveRowEventHandler ScriptLeaveRow;
         
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(38)]
-        public virtual bool DAutoHeadings
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DAutoHeadings", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.DAutoHeadings;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DAutoHeadings", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.DAutoHeadings = value;
-            }
-        }
+        public event _DSpreadEvents_ScriptLeaveCellEventHandler ScriptLeaveCell;
         
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(39)]
-        public virtual bool DAutoSave
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DAutoSave", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.DAutoSave;
+        public event _DSpreadEvents_ScriptDragDropBlockEventHandler ScriptDragDropBlock;
+        
+        public event _DSpreadEvents_ScriptDataFillEventHandler ScriptDataFill;
+        
+        public event _DSpreadEvents_ScriptCustomFunctionEventHandler ScriptCustomFunction;
+        
+        /// <summary>
+        /// The Event suffix on MouseUpEvent, ClickEvent, KeyDownEvent and similar names avoids
+        /// hiding the Control events of the same names inherited through AxHost.
+        /// </summary>
+        public event _DSpreadEvents_MouseUpEventHandler MouseUpEvent;
+
+        public virtual void AboutBox() {
+            // Every method here checks ocx first, because the underlying control exists only once
+            // the ActiveX object has been created and attached, not before and not after it is
+            // released. Calling without it throws InvalidActiveXStateException naming the method,
+            // instead of a null reference error.
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("AboutBox", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DAutoSave", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.DAutoSave = value;
+            this.ocx.AboutBox();
+        }
+
+        /// <summary>
+        ///<para>Causes a recalculation of all active cells in a FarPoint Spread OCX and a display update.</para>
+        ///</summary>
+        public virtual void CtlRefresh() {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("CtlRefresh", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
+            this.ocx.Refresh();
         }
         
         /// <summary>
-        /// The enum value is passed through as is. A number cast to DAutoSizeColsConstants outside
-        /// its defined constants is not rejected here.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(40)]
-        public virtual NorneTec.DAutoSizeColsConstants DAutoSizeCols
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DAutoSizeCols", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.DAutoSizeCols;
+        ///<para>Saves the contents of the control to a tab-delimited file.</para>
+        ///</summary>
+        public virtual bool SaveTabFileU(string fileName) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("SaveTabFileU", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DAutoSizeCols", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.DAutoSizeCols = value;
-            }
+            return this.ocx.SaveTabFileU(fileName);
         }
         
         /// <summary>
-        /// There is no range check in the wrapper. Zero, negative or oversized column numbers reach
-        /// the component unchanged.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(41)]
-        public virtual int DestCol
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DestCol", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.DestCol;
+        ///<para>Exports the contents of the entire spreadsheet to a text file.</para>
+        ///</summary>
+        public virtual bool ExportToTextFileU(string fileName, string cellDelim, string colDelim, string rowDelim, NorneTec.ExportToTextFileConstants flags, string logFile) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("ExportToTextFileU", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DestCol", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.DestCol = value;
-            }
+            return this.ocx.ExportToTextFileU(fileName, cellDelim, colDelim, rowDelim, flags, logFile);
         }
         
         /// <summary>
-        /// Like DestCol, this is unchecked and any int is forwarded.
-        /// </summary>
-        [System.Runtime.InteropServices.DispIdAttribute(42)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual int DestRow
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DestRow", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.DestRow;
+        ///<para>Exports the contents of the specified cell range to a text file.</para>
+        ///</summary>
+        public virtual bool ExportRangeToTextFileU(int col, int row, int col2, int row2, string fileName, string cellDelim, string colDelim, string rowDelim, NorneTec.ExportRangeToTextFileConstants flags, string logFile) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("ExportRangeToTextFileU", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DestRow", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.DestRow = value;
-            }
-        }
-        
-        [System.Runtime.InteropServices.DispIdAttribute(43)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual bool DInformActiveRowChange
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DInformActiveRowChange", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.DInformActiveRowChange;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DInformActiveRowChange", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.DInformActiveRowChange = value;
-            }
-        }
-        
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(44)]
-        public virtual bool DisplayColHeaders
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DisplayColHeaders", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.DisplayColHeaders;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DisplayColHeaders", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.DisplayColHeaders = value;
-            }
-        }
-        
-        [System.Runtime.InteropServices.DispIdAttribute(45)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual bool DisplayRowHeaders
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DisplayRowHeaders", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.DisplayRowHeaders;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DisplayRowHeaders", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.DisplayRowHeaders = value;
-            }
+            return this.ocx.ExportRangeToTextFileU(col, row, col2, row2, fileName, cellDelim, colDelim, rowDelim, flags, logFile);
         }
         
         /// <summary>
-        /// The enum value is forwarded unvalidated, as with DAutoSizeCols.
+        /// Turns a single control event on or off by its flag; get_EventEnabled reads the same
+        /// setting back.
         /// </summary>
-        [System.Runtime.InteropServices.DispIdAttribute(46)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual NorneTec.EditEnterActionConstants EditEnterAction
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("EditEnterAction", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.EditEnterAction;
+        public virtual void set_EventEnabled(NorneTec.EVENTENABLEDConstants @event, bool value) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("set_EventEnabled", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("EditEnterAction", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.EditEnterAction = value;
-            }
+            this.ocx.set_EventEnabled(@event, value);
         }
         
         /// <summary>
-        /// The public name is CtlEditMode, but it maps to the component's EditMode member. Both
-        /// exception messages use the public name so callers see the name they wrote. Keep those
-        /// strings in step if the property is renamed.
+        /// The event flag is forwarded unchanged; the result reports whether the control currently
+        /// raises that event.
         /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(47)]
-        public virtual bool CtlEditMode
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CtlEditMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                // This reads EditMode, not CtlEditMode. The two names differ only on this side of
-                // the boundary.
-                return this.ocx.EditMode;
+        public virtual bool get_EventEnabled(NorneTec.EVENTENABLEDConstants @event) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("get_EventEnabled", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CtlEditMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.EditMode = value;
-            }
-        }
-        
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(48)]
-        public virtual bool EditModePermanent
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("EditModePermanent", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.EditModePermanent;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("EditModePermanent", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.EditModePermanent = value;
-            }
-        }
-        
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(49)]
-        public virtual bool EditModeReplace
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("EditModeReplace", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.EditModeReplace;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("EditModeReplace", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.EditModeReplace = value;
-            }
+            return this.ocx.get_EventEnabled(@event);
         }
         
         /// <summary>
-        /// The value is a 16-bit short, so callers holding an int must narrow it explicitly.
-        /// Anything outside -32768 to 32767 cannot be represented.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(50)]
-        public virtual short FileNum
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FileNum", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.FileNum;
+        ///<para>Searches for text in a range of a row.</para>
+        ///</summary>
+        public virtual int SearchRow(int lRow, int lColStart, int lColEnd, string text, NorneTec.SearchFlagsConstants searchFlags) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("SearchRow", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FileNum", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.FileNum = value;
-            }
-        }
-        
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(51)]
-        public virtual short FloatDefCurrencyChar
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FloatDefCurrencyChar", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.FloatDefCurrencyChar;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FloatDefCurrencyChar", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.FloatDefCurrencyChar = value;
-            }
+            return this.ocx.SearchRow(lRow, lColStart, lColEnd, text, searchFlags);
         }
         
         /// <summary>
-        /// This is a short character code like FloatDefCurrencyChar. For example, '.' is 46 and ','
-        /// is 44.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(52)]
-        public virtual short FloatDefDecimalChar
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FloatDefDecimalChar", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.FloatDefDecimalChar;
+        ///<para>Searches for text in a range of a column.</para>
+        ///</summary>
+        public virtual int SearchCol(int lCol, int lRowStart, int lRowEnd, string text, NorneTec.SearchFlagsConstants searchFlags) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("SearchCol", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FloatDefDecimalChar", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.FloatDefDecimalChar = value;
-            }
+            return this.ocx.SearchCol(lCol, lRowStart, lRowEnd, text, searchFlags);
         }
         
         /// <summary>
-        /// This is a short character code like FloatDefCurrencyChar, with the same wrap for chars
-        /// above 32767.
-        /// </summary>
-        [System.Runtime.InteropServices.DispIdAttribute(53)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual short FloatDefSepChar
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FloatDefSepChar", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.FloatDefSepChar;
+        ///<para>Interchanges a range of rows with another specified range of rows (including data).</para>
+        ///</summary>
+        public virtual void SwapRowRange(int lRow, int lRow2, int lRowDest) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("SwapRowRange", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("FloatDefSepChar", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.FloatDefSepChar = value;
-            }
+            this.ocx.SwapRowRange(lRow, lRow2, lRowDest);
         }
         
         /// <summary>
-        /// The string is passed unchanged, with no parsing, trimming or validation in the wrapper.
-        /// </summary>
-        [System.Runtime.InteropServices.DispIdAttribute(54)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual string Formula
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Formula", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.Formula;
+        ///<para>Interchanges a range of columns with another specified range of columns (including data).</para>
+        ///</summary>
+        public virtual void SwapColRange(int lCol, int lCol2, int lColDest) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("SwapColRange", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Formula", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.Formula = value;
-            }
+            this.ocx.SwapColRange(lCol, lCol2, lColDest);
         }
         
         /// <summary>
-        /// Colours cross the boundary as a 32-bit OLE colour (ComAliasName UInt32), not as a .NET
-        /// Color. The OLE form keeps red in the low byte, so Color.Red (255, 0, 0) goes out as
-        /// 0x000000FF and Color.Blue as 0x00FF0000. It has no alpha channel, so the alpha of a
-        /// partly transparent Color is not carried across.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(55)]
-        [System.Runtime.InteropServices.ComAliasNameAttribute("System.UInt32")]
-        public virtual System.Drawing.Color GrayAreaBackColor
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GrayAreaBackColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                // A new Color is built from the OLE value on every read. Compare results with
-                // ToArgb() rather than ==, because Color equality also compares name and
-                // known-colour state, not just the channels.
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.GrayAreaBackColor);
+        ///<para>Moves a range of rows to another specified range of rows.</para>
+        ///</summary>
+        public virtual void MoveRowRange(int lRow, int lRow2, int lRowDest) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("MoveRowRange", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GrayAreaBackColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                // The conversion happens here, so the component is only ever given the OLE form.
-                this.ocx.GrayAreaBackColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
-            }
+            this.ocx.MoveRowRange(lRow, lRow2, lRowDest);
         }
         
         /// <summary>
-        /// This uses the same OLE colour conversion as GrayAreaBackColor, with the same loss of
-        /// alpha.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(56)]
-        [System.Runtime.InteropServices.ComAliasNameAttribute("System.UInt32")]
-        public virtual System.Drawing.Color GridColor
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GridColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.GridColor);
+        ///<para>Moves a range of columns to another specified range of columns.</para>
+        ///</summary>
+        public virtual void MoveColRange(int lCol, int lCol2, int lColDest) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("MoveColRange", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GridColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.GridColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
-            }
-        }
-        
-        [System.Runtime.InteropServices.DispIdAttribute(57)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual bool GridShowHoriz
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GridShowHoriz", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.GridShowHoriz;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GridShowHoriz", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.GridShowHoriz = value;
-            }
-        }
-        
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(58)]
-        public virtual bool GridShowVert
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GridShowVert", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.GridShowVert;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GridShowVert", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.GridShowVert = value;
-            }
-        }
-        
-        [System.Runtime.InteropServices.DispIdAttribute(59)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual bool GridSolid
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GridSolid", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.GridSolid;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GridSolid", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.GridSolid = value;
-            }
+            this.ocx.MoveColRange(lCol, lCol2, lColDest);
         }
         
         /// <summary>
-        /// Browsable(false) also hides this from the property window, on top of the Hidden
-        /// serialization. The handle is carried as a 32-bit int (ComAliasName Int32).
-        /// </summary>
-        [System.Runtime.InteropServices.DispIdAttribute(60)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.ComAliasNameAttribute("System.Int32")]
-        [System.ComponentModel.Browsable(false)]
-        public virtual int hDCPrinter
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("hDCPrinter", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.hDCPrinter;
+        ///<para>Copies a range of rows to another specified range of rows.</para>
+        ///</summary>
+        public virtual void CopyRowRange(int lRow, int lRow2, int lRowDest) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("CopyRowRange", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("hDCPrinter", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.hDCPrinter = value;
-            }
+            this.ocx.CopyRowRange(lRow, lRow2, lRowDest);
         }
         
         /// <summary>
-        /// This is a 16-bit short like FileNum and is forwarded unchanged.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(61)]
-        public virtual short InterfaceDesigner
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("InterfaceDesigner", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.InterfaceDesigner;
+        ///<para>Copies a range of columns to another specified range of columns.</para>
+        ///</summary>
+        public virtual void CopyColRange(int lCol, int lCol2, int lColDest) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("CopyColRange", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("InterfaceDesigner", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.InterfaceDesigner = value;
-            }
+            this.ocx.CopyColRange(lCol, lCol2, lColDest);
         }
         
         /// <summary>
-        /// This is settable as well as readable. The wrapper adds nothing in either direction.
-        /// </summary>
-        [System.Runtime.InteropServices.DispIdAttribute(62)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual bool IsBlockSelected
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("IsBlockSelected", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.IsBlockSelected;
+        ///<para>Returns the column index of a column using the column ID.</para>
+        ///</summary>
+        public virtual int GetColFromID(string colID) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("GetColFromID", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("IsBlockSelected", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.IsBlockSelected = value;
-            }
+            return this.ocx.GetColFromID(colID);
         }
         
         /// <summary>
-        /// This is unchecked like DestCol, so any int is forwarded.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(63)]
-        public virtual int LeftCol
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LeftCol", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.LeftCol;
+        ///<para>Removes the spanning from the specified cell.</para>
+        ///</summary>
+        public virtual void RemoveCellSpan(int lCol, int lRow) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("RemoveCellSpan", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LeftCol", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.LeftCol = value;
-            }
+            this.ocx.RemoveCellSpan(lCol, lRow);
         }
         
         /// <summary>
-        /// This is passed through as is. The wrapper keeps no link between it and LockBackColor or
-        /// LockForeColor.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(64)]
-        public virtual bool Lock
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Lock", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.Lock;
+        ///<para>Gets the span of the specified cell.</para>
+        ///</summary>
+        public virtual NorneTec.GetCellSpanConstants GetCellSpan(int lCol, int lRow, ref object pvColAnchor, ref object pvRowAnchor, ref object pvNumCols, ref object pvNumRows) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("GetCellSpan", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Lock", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.Lock = value;
-            }
+            return this.ocx.GetCellSpan(lCol, lRow, ref pvColAnchor, ref pvRowAnchor, ref pvNumCols, ref pvNumRows);
         }
         
         /// <summary>
-        /// This uses the same OLE colour conversion as GrayAreaBackColor. Read and write go through
-        /// GetColorFromOleColor and GetOleColorFromColor.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(65)]
-        [System.Runtime.InteropServices.ComAliasNameAttribute("System.UInt32")]
-        public virtual System.Drawing.Color LockBackColor
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LockBackColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.LockBackColor);
+        ///<para>Spans cell references in a Spread control.</para>
+        ///</summary>
+        public virtual bool AddCellSpan(int lCol, int lRow, int lNumCols, int lNumRows) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("AddCellSpan", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LockBackColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.LockBackColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
-            }
+            return this.ocx.AddCellSpan(lCol, lRow, lNumCols, lNumRows);
         }
         
         /// <summary>
-        /// This uses the same OLE colour conversion as GrayAreaBackColor. The alpha channel is
-        /// dropped on a set.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(66)]
-        [System.Runtime.InteropServices.ComAliasNameAttribute("System.UInt32")]
-        public virtual System.Drawing.Color LockForeColor
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LockForeColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return System.Windows.Forms.AxHost.GetColorFromOleColor(this.ocx.LockForeColor);
+        ///<para>Updates the display of a virtual control.</para>
+        ///</summary>
+        public virtual void VirtualRefresh() {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("VirtualRefresh", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LockForeColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.LockForeColor = System.Windows.Forms.AxHost.GetOleColorFromColor(value);
-            }
+            this.ocx.VirtualRefresh();
         }
         
         /// <summary>
-        /// The wrapper sets no lower or upper bound, so 0 or negative values reach the component
-        /// unchanged. Whatever happens to cells beyond a reduced count is decided by the component.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(67)]
-        public virtual int MaxCols
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MaxCols", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.MaxCols;
+        ///<para>Allows you to remove one item from a type combo box.</para>
+        ///</summary>
+        public virtual void TypeComboBoxRemoveItem(int lCol, int lRow, short nIndex) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("TypeComboBoxRemoveItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MaxCols", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.MaxCols = value;
-            }
+            this.ocx.TypeComboBoxRemoveItem(lCol, lRow, nIndex);
         }
         
         /// <summary>
-        /// This is unbounded in the wrapper, the same as MaxCols.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(68)]
-        public virtual int MaxRows
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MaxRows", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.MaxRows;
+        ///<para>Allows you to clear all items from a type combo box.</para>
+        ///</summary>
+        public virtual void TypeComboBoxClear(int lCol, int lRow) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("TypeComboBoxClear", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MaxRows", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.MaxRows = value;
-            }
+            this.ocx.TypeComboBoxClear(lCol, lRow);
         }
         
         /// <summary>
-        /// The double is forwarded as is, including NaN or infinity. The wrapper does no checking.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(69)]
-        public virtual double MaxTextCellHeight
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MaxTextCellHeight", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.MaxTextCellHeight;
+        ///<para>Swaps a range of cells with another specified range of cells (including data).</para>
+        ///</summary>
+        public virtual void SwapRange(int lCol, int lRow, int lCol2, int lRow2, int lColDest, int lRowDest) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("SwapRange", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MaxTextCellHeight", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.MaxTextCellHeight = value;
-            }
+            this.ocx.SwapRange(lCol, lRow, lCol2, lRow2, lColDest, lRowDest);
         }
         
         /// <summary>
-        /// This is forwarded unchecked, like MaxTextCellHeight.
-        /// </summary>
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(70)]
-        public virtual double MaxTextCellWidth
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MaxTextCellWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.MaxTextCellWidth;
+        ///<para>This method allows you to sort multiple keys.</para>
+        ///</summary>
+        public virtual bool Sort(int lCol, int lRow, int lCol2, int lRow2, NorneTec.SortByConstants nSortBy, [Optional] ref object sortKeys, [Optional] ref object sortKeyOrders) {
+            if ((this.ocx == null)) {
+                throw new AxHost.InvalidActiveXStateException("Sort", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MaxTextCellWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.MaxTextCellWidth = value;
-            }
+            // sortKeys and sortKeyOrders pass by ref and are optional, so they may be left as
+            // missing values. When they are supplied they are passed straight to the control,
+            // which defines the multi-key layout.
+            return this.ocx.Sort(lCol, lRow, lCol2, lRow2, nSortBy, ref sortKeys, ref sortKeyOrders);
         }
         
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        [System.Runtime.InteropServices.DispIdAttribute(71)]
-        public virtual bool MoveActiveOnFocus
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MoveActiveOnFocus", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.MoveActiveOnFocus;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MoveActiveOnFocus", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.MoveActiveOnFocus = value;
-            }
-        }
+        public event _DSpreadEvents_MouseMoveEventHandler MouseMoveEvent;
         
-        /// <summary>
-        /// This is settable here even though it is a count. The wrapper forwards it on its own and
-        /// does not keep it consistent with MultiSelIndex.
-        /// </summary>
-        [System.Runtime.InteropServices.DispIdAttribute(72)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual int MultiSelCount
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MultiSelCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.MultiSelCount;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MultiSelCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.MultiSelCount = value;
-            }
-        }
+        public event _DSpreadEvents_MouseDownEventHandler MouseDownEvent;
         
-        /// <summary>
-        /// This is forwarded independently of MultiSelCount. The wrapper checks no index against
-        /// the count, so any needed order between setting the two is left to the caller.
-        /// </summary>
-        [System.Runtime.InteropServices.DispIdAttribute(73)]
-        [System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)]
-        public virtual int MultiSelIndex
-        {
-            get
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MultiSelIndex", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.MultiSelIndex;
-            }
-            set
-            {
-                if ((this.ocx == null))
-                {
-                    throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MultiSelIndex", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.MultiSelIndex = value;
-            }
-        }
+        public event _DSpreadEvents_KeyUpEventHandler KeyUpEvent;
+        
+        public event _DSpreadEvents_KeyPressEventHandler KeyPressEvent;
+        
+        public event _DSpreadEvents_KeyDownEventHandler KeyDownEvent;
+        
+        public event _DSpreadEvents_AfterUserSortEventHandler AfterUserSort;
+        
+        public event _DSpreadEvents_BeforeUserSortEventHandler BeforeUserSort;
+        
+        public event _DSpreadEvents_OLEStartDragEventHandler OLEStartDrag;
+        
+        public event _DSpreadEvents_OLESetDataEventHandler OLESetData;
+        
+        public event _DSpreadEvents_OLEGiveFeedbackEventHandler OLEGiveFeedback;
+        
+        public event _DSpreadEvents_OLEDragOverEventHandler OLEDragOver;
+        
+        public event _DSpreadEvents_OLEDragDropEventHandler OLEDragDrop;
+        
+        public event _DSpreadEvents_OLECompleteDragEventHandler OLECompleteDrag;
+        
+        public event _DSpreadEvents_EditChangeEventHandler EditChange;
+        
+        public event _DSpreadEvents_TextTipFetchEventHandler TextTipFetch;
+        
+        public event _DSpreadEvents_ComboSelChangeEventHandler ComboSelChange;
+        
+        public event _DSpreadEvents_ComboDropDownEventHandler ComboDropDown;
+        
+        public event _DSpreadEvents_ComboCloseUpEventHandler ComboCloseUp;
+        
+        public event _DSpreadEvents_PrintMsgBoxEventHandler PrintMsgBox;
+        
+        public event _DSpreadEvents_VirtualClearDataEventHandler VirtualClearData;
+        
+        public event _DSpreadEvents_UserFormulaEnteredEventHandler UserFormulaEntered;
+        
+        public event _DSpreadEvents_TopLeftChangeEventHandler TopLeftChange;
+        
+        public event _DSpreadEvents_SelChangeEventHandler SelChange;
+        
+        public event _DSpreadEvents_RowHeightChangeEventHandler RowHeightChange;
+        
+        public event _DSpreadEvents_RightClickEventHandler RightClick;
+        
+        public event _DSpreadEvents_QueryDataEventHandler QueryData;
+        
+        public event _DSpreadEvents_QueryAdvanceEventHandler QueryAdvance;
+        
+        public event _DSpreadEvents_PrintAbortEventHandler PrintAbort;
+        
+        public event _DSpreadEvents_LeaveRowEventHandler LeaveRow;
+        
+        public event _DSpreadEvents_LeaveCellEventHandler LeaveCell;
+        
+        public event _DSpreadEvents_EnterRowEventHandler EnterRow;
+        
+        public event _DSpreadEvents_EditModeEventHandler EditModeEvent;
+        
+        public event _DSpreadEvents_EditErrorEventHandler EditError;
+        
+        public event _DSpreadEvents_DrawItemEventHandler DrawItem;
+        
+        public event _DSpreadEvents_DragDropBlockEventHandler DragDropBlock;
+        
+        public event _DSpreadEvents_DblClickEventHandler DblClick;
+        
+        public event _DSpreadEvents_DataFillEventHandler DataFill;
+        
+        public event _DSpreadEvents_DataColConfigEventHandler DataColConfig;
+        
+        public event _DSpreadEvents_CustomFunctionEventHandler CustomFunction;
+        
+        public event _DSpreadEvents_ColWidthChangeEventHandler ColWidthChange;
+        
+        public event _DSpreadEvents_ClickEventHandler ClickEvent;
+        
+        public event _DSpreadEvents_ChangeEventHandler Change;
+        
+        public event _DSpreadEvents_ButtonClickedEventHandler ButtonClicked;
+        
+        public event _DSpreadEvents_BlockSelectedEventHandler BlockSelected;
+        
+        public event _DSpreadEvents_AdvanceEventHandler Advance;
     }
 }
