@@ -212,7 +212,7 @@ Partial Public Class frmRegister
         Me.tabWizard.Controls.Add(Me.tbpIdentity)
         Me.tabWizard.Controls.Add(Me.tbpHear)
         Me.tabWizard.Controls.Add(Me.tbpActivity)
-        Me.tabWizard.Controls.Add(Me.tbpJocFunction)
+        Me.tabWizard.Controls.Add(Me.tbpJobFunction)
         Me.tabWizard.Controls.Add(Me.tbpUsing)
         Me.tabWizard.Controls.Add(Me.tbpFinish)
         Me.tabWizard.Controls.Add(Me.tbpActivate)
@@ -248,7 +248,7 @@ Partial Public Class frmRegister
         Tab5.Tag = "x"
         Tab5.Text = resources.GetString("UltraTab5.Text")
         Tab5.ToolTipText = resources.GetString("UltraTab5.ToolTipText")
-        Tab6.TabPage = Me.tbpJocFunction
+        Tab6.TabPage = Me.tbpJobFunction
         Tab6.Tag = "x"
         Tab6.Text = resources.GetString("UltraTab6.Text")
         Tab6.ToolTipText = resources.GetString("UltraTab6.ToolTipText")
@@ -411,7 +411,7 @@ Partial Public Class frmRegister
         Me.tbpIdentity.ResumeLayout(False)
         Me.tbpHear.ResumeLayout(False)
         Me.tbpActivity.ResumeLayout(False)
-        Me.tbpJocFunction.ResumeLayout(False)
+        Me.tbpJobFunction.ResumeLayout(False)
         Me.tbpUsing.ResumeLayout(False)
         Me.tbpFinish.ResumeLayout(False)
         CType(Me.tabWizard, System.ComponentModel.ISupportInitialize).EndInit()

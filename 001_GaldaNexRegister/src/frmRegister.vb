@@ -17,7 +17,7 @@ Partial Public Class frmRegister
     Friend WithEvents txtPhone As System.Windows.Forms.TextBox
     Friend WithEvents tbpHear As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents tbpActivity As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents tbpJocFunction As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents tbpJobFunction As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents tbpUsing As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents tbpRegister As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Public WithEvents txtCompany As System.Windows.Forms.TextBox
@@ -167,7 +167,7 @@ Partial Public Class frmRegister
                 ElseIf .TabPage Is tbpRegister Then
                     If FieldIsEmpty(txtEmail) Then Exit Sub
                 ' Survey pages need at least one ticked option before moving on.
-                ElseIf .TabPage Is tbpHear OrElse .TabPage Is tbpActivity OrElse .TabPage Is tbpJocFunction OrElse .TabPage Is tbpUsing Then
+                ElseIf .TabPage Is tbpHear OrElse .TabPage Is tbpActivity OrElse .TabPage Is tbpJobFunction OrElse .TabPage Is tbpUsing Then
                     If CheckAtLeastOne(.TabPage) Then Exit Sub
                 End If
 
