@@ -229,7 +229,7 @@ Partial Public Class frmRegister
         Me.tabWizard.SharedControlsPage = Me.UltraTabSharedControlsPage1
         Me.hpWindow.SetShowHelp(Me.tabWizard, CType(resources.GetObject("tabWizard.ShowHelp"), Boolean))
         Me.tabWizard.Size = CType(resources.GetObject("tabWizard.Size"), System.Drawing.Size)
-        Me.tabWizard.Style = CType(8, Infragistics.Win.UltraWinTabControl.UltraTabControlStyle)
+        Me.tabWizard.Style = Infragistics.Win.UltraWinTabControl.UltraTabControlStyle.Wizard
         Me.tabWizard.TabIndex = CType(resources.GetObject("tabWizard.TabIndex"), Integer)
         Tab1.TabPage = Me.tbpActivate
         Tab1.Text = resources.GetString("UltraTab1.Text")
